@@ -1,0 +1,60 @@
+Partial Class DeviceControlDialog
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents OK_Button As System.Windows.Forms.Button
+    Friend WithEvents Cancel_Button As System.Windows.Forms.Button
+    Friend WithEvents DeviceControlLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents C1ControlGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C3ControlGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C2ControlGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ObControlGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ObGroupBoxUseAc As System.Windows.Forms.GroupBox
+    Friend WithEvents ObUseAcNoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ObUseAcYesRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ObGroupBoxCharge As System.Windows.Forms.GroupBox
+    Friend WithEvents ObChargeAutoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ObChargeOnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ObChargeOffRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ObGroupBoxInverter As System.Windows.Forms.GroupBox
+    Friend WithEvents ObInverterSearchRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ObInverterOnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ObInverterOffRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents MessageTextLabel As System.Windows.Forms.Label
+    Friend WithEvents AutoUseACGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents testLabel1 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownOffVoltBat As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownOnVoltBat As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownNoUseDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ObUseACInFloatCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownUseDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ObAcUseAutoCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ObUseAC_ACPresentCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents C1ClearLog4354Button As System.Windows.Forms.Button
+    Friend WithEvents NotInFloatLabel As System.Windows.Forms.Label
+    Friend WithEvents AutoChargeGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents AutoChargeOnCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AutoOnLabel5 As System.Windows.Forms.Label
+    Friend WithEvents ChargStartLabel5 As System.Windows.Forms.Label
+    Friend WithEvents AutoChrStartVoltNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CharStopLabel6 As System.Windows.Forms.Label
+    Friend WithEvents AutoChrStopVoltNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ObBatVLabel As System.Windows.Forms.Label
+    Friend WithEvents C1Aux2ContGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ObManualControlsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ObAutoControlsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents C3ClearLog4354Button As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents C2ClearLog4354Button As System.Windows.Forms.Button
+    Friend WithEvents C1Aux1ContGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C1ControlAux1AutoRadio As System.Windows.Forms.RadioButton
+End Class

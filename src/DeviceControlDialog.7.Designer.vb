@@ -1,0 +1,56 @@
+Partial Class DeviceControlDialog
+	Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C5ControlErrLabel As System.Windows.Forms.Label
+    Friend WithEvents C5Aux1ContGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C5ControlAux1AutoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C5ControlAux1OnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C5ControlAux1OffRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C5Aux2ContGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C5ControlAux2AutoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C5ControlAux2OnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C5ControlAux2OffRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents C5ClearLog4354Button As System.Windows.Forms.Button
+    Friend WithEvents C6ControlGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C6ControlErrLabel As System.Windows.Forms.Label
+    Friend WithEvents C6Aux1ContGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C6ControlAux1AutoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C6ControlAux1OnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C6ControlAux1OffRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C6Aux2ContGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C6ControlAux2AutoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C6ControlAux2OnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C6ControlAux2OffRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents C6ClearLog4354Button As System.Windows.Forms.Button
+    Friend WithEvents C7ControlErrLabel As System.Windows.Forms.Label
+    Friend WithEvents C7Aux1ContGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C7ControlAux1AutoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C7ControlAux1OnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C7ControlAux1OffRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C7Aux2ContGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents C7ControlAux2AutoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C7ControlAux2OnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents C7ControlAux2OffRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents C7ClearLog4354Button As System.Windows.Forms.Button
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents AutoUseC7Aux1LoTempCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents C7Auto1LowTempHiNumUpDn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents C7Auto1LowTempLowNumUpDn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents AutoUseC7Aux1HiTempCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents C7Auto1HiTempHiNumUpDn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents C7Auto1HiTempLowNumUpDn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents C7UseBatWavCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents C7BatWavFileTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C7WavBatTemUpDn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents C7RepetTimeNumUpDn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents C7WavFetTemUpDn As System.Windows.Forms.NumericUpDown
+End Class

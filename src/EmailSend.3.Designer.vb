@@ -1,0 +1,4 @@
+Partial Class EmailSend
+    Inherits System.Windows.Forms.Form
+
+End Class

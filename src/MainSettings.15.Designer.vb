@@ -1,0 +1,4 @@
+Partial Class MainSettings
+	Inherits System.Windows.Forms.Form
+
+End Class
