@@ -177,5 +177,6 @@ Module GlobalDeviceControl
 
    
     Public DebugText As String
+    Public ClassicDllErrorText As String = ""
 
 End Module

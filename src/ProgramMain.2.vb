@@ -7,6 +7,39 @@ Partial Public Class ProgramMain
         Clasic1UpDate()
     End Sub
 
+    Private Sub UpdateTimer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateTimer1.Tick
+        ' A poll that still shows a dialog keeps the next one from starting.
+        If MyDialogBoxForm.Visible Then Exit Sub
+        Main()
+    End Sub
+
+    ''' <summary>
+    ''' Reads Classic 1: index n of ReturnedRegisters1 is register 4102+n (wire address 4101+n),
+    ''' and with a WhizBang Jr index n of ReturnedRegistersWBJR1 is register 4362+n.
+    ''' </summary>
+    Friend Sub GetClassic1Data()
+        ipAddress = Classic1_Ip
+        tcpPort = CInt(Val(Classic1_Port))
+        ReadRegisterValues(4101, 64)
+        ' A read that failed before the array was reset counts as failed too.
+        If ExceptionMessage <> "" Then ReDim ReturnedRegisters(150)
+        ReturnedRegisters1 = ReturnedRegisters
+        ExceptionMessage1 = ExceptionMessage
+        If My.Settings.CL1WbJrInst And ExceptionMessage = "" Then
+            ReadRegisterValues(4361, 19)
+            If ExceptionMessage = "" Then System.Array.Copy(responseData, ReturnedRegistersWBJR1, responseData.Length)
+        End If
+    End Sub
+
+    ''' <summary>Polls every other device that is added.</summary>
+    Friend Sub GetOtherDevices()
+        GetOtherClassics()
+        If My.Settings.AddOutbackAXSCheckBox Then GetOutbackData()
+        If My.Settings.AddConextCheckbox Then GetConextXwData()
+        SendEmailAlerts()
+        If My.Settings.WebPageMake Then CreateWebData()
+    End Sub
+
 
     Public Sub Clasic1UpDate()
         ' The LED stays yellow while polling and turns blue only when the read succeeds with no

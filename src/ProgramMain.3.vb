@@ -15,7 +15,7 @@ Partial Public Class ProgramMain
     ''' caption from the user's display settings. Only settings are read and controls changed here;
     ''' no device is contacted.
     ''' </summary>
-    Private Sub main_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Size = My.Settings.MyMainFormSize
         Location = My.Settings.MyMainFormLocation
@@ -35,6 +35,8 @@ Partial Public Class ProgramMain
         ' arithmetic. Only unit 1's interval is read in this routine, so UpdateTime follows
         ' Classic 1's setting alone.
         UpdateTime = C1UpDate_Time * (1000 * 60)      ' milliseconds
+        UpdateTimer1.Interval = UpdateTime
+        UpdateTimer1.Start()
         ' ClassicTempTableLayoutPanel follows Show_AUX_TempCheck alone, not any unit's add or show
         ' setting.
         If My.Settings.Show_AUX_TempCheck Then

@@ -69,4 +69,9 @@ Partial Public Class ProgramMain
 
 #End Region
 
+    Private Sub ProgramMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        My.Settings.MyMainFormSize = Size
+        My.Settings.MyMainFormLocation = Location
+    End Sub
+
 End Class

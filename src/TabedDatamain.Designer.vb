@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class TabedDatamain
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1728,4 +1744,37 @@ Partial Class TabedDatamain
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents Block6TabPage As System.Windows.Forms.TabPage
+    Friend WithEvents Block8TabPage As System.Windows.Forms.TabPage
+    Friend WithEvents Block9TabPage As System.Windows.Forms.TabPage
+    Friend WithEvents CT1FeildDataGridViewColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT1IDDataGridViewColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT1MFieldDataGridViewColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT1MbusDataGridViewColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT1RawDatDataGridViewColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT1ValueDataGridViewColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT1WriteDataGridViewColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT2FeildDataGridViewColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT2IDDataGridViewColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT2MFieldDataGridViewColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT2MbusDataGridViewColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT2RawDatDataGridViewColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT2ValueDataGridViewColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT2WriteDataGridViewButtonColumn4 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents CT3FeildDataGridViewColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT3IDDataGridViewColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT3MFieldDataGridViewColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT3MbusDataGridViewColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT3RawDatDataGridViewCollumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT3ValueDataGridViewColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CT3WriteDataGridViewButtonColumn4 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents Classic1DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Classic2DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Classic3DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ClassicSettingsTab As System.Windows.Forms.TabPage
+    Friend WithEvents ClassicTabIpSetButton As System.Windows.Forms.Button
+    Friend WithEvents GetClassicDataButton2 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanelClassicHeader3 As System.Windows.Forms.TableLayoutPanel
 End Class
