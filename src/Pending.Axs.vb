@@ -56,3 +56,7 @@ Partial Class ProgramMain
     Friend Sub GetOutbackData()
     End Sub
 End Class
+Partial Class DeviceControlDialog
+    Private Sub SetOutbackRadios()
+    End Sub
+End Class
