@@ -26,6 +26,7 @@ Public Class ClassicOneTests
         MySettings.Default.Classic1IP = "127.0.0.1"
         MySettings.Default.Classic1Port = CStr(FreePort())
         Dim main = MyProject.Forms.ProgramMain
+        main.Show()
         Using answerer As New DialogAnswerer
             main.Main()
             Assert.NotEmpty(answerer.Shown)
