@@ -48,15 +48,3 @@ Public Class WriteDataAXSDialog
     Public Wrawval As Integer
     Public Wfieldval As String
 End Class
-Partial Class ProgramMain
-    Public Sub CountDownTimerStart(ByVal seconds As Integer)
-    End Sub
-End Class
-Partial Class ProgramMain
-    Friend Sub GetOutbackData()
-    End Sub
-End Class
-Partial Class DeviceControlDialog
-    Private Sub SetOutbackRadios()
-    End Sub
-End Class
