@@ -81,7 +81,7 @@ Module AxsAuto_Fuctions
                 'ITIME NOT UP 
                 If Not GlobalDeviceControl.UseAC_TimerRuning Then ' use delay
                     GlobalDeviceControl.UseAC_DelayTimeUp = False
-                    ProgramMain.UseAC_Timer1.Interval = GlobalDeviceControl.NotUseAC_UpdateTime
+                    ProgramMain.UseAC_Timer1.Interval = GlobalDeviceControl.UseAC_UpdateTime
                     ProgramMain.UseAC_Timer1.Enabled = True
                     ProgramMain.UseAC_Timer1.Start()
                     GlobalDeviceControl.UseAC_TimerRuning = True

@@ -502,9 +502,9 @@ functionerror:
 
         i = fullpath.Length - 1
 
-        ' Walks back to the last backslash. The result has no trailing backslash, so callers
-        ' append "\". Example: "C:\App\x.exe" gives "C:\App".
-        Do Until fullpath.Substring(i, 1) = "\"
+        ' Walks back to the last backslash, or slash under Mono. The result has no trailing
+        ' separator, so callers append "\". Example: "C:\App\x.exe" gives "C:\App".
+        Do Until fullpath.Substring(i, 1) = "\" Or fullpath.Substring(i, 1) = "/"
             i -= 1
         Loop
         sAppPath = fullpath.Substring(0, i)

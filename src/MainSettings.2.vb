@@ -31,11 +31,13 @@ Partial Public Class MainSettings
         AXS_Port = My.Settings.OutbackAXSPort
         ' C1UpDate_Time is reloaded here with the AXS values, not in the Classic1 block.
         C1UpDate_Time = My.Settings.C1UpDateTime
+        UpdateTime = C1UpDate_Time * (1000 * 60)      ' milliseconds
+        ProgramMain.UpdateTimer1.Interval = UpdateTime
 
         Classic2_Ip = My.Settings.Classic2IP
         Classic2_Port = My.Settings.Classic2Port
         Classic2_Name = My.Settings.Classic2Name
-        Classic2_Serial = My.Settings.Classic3Ser
+        Classic2_Serial = My.Settings.Classic2Ser
         C2Con_TimeOut = My.Settings.C2ConTimeOut
 
         Classic3_Ip = My.Settings.Classic3IP

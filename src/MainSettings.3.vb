@@ -2,6 +2,19 @@ Partial Public Class MainSettings
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Same rule as controller 3, applied to controller 2.
+    ''' </summary>
+    Private Sub ShowC2onMainCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowC2onMainCheckBox.CheckedChanged
+        If My.Settings.AddSecondClassic_Check = True And ShowC2onMainCheckBox.Checked = True Then
+            ProgramMain.Classic2GroupBox.Visible = True
+            My.Settings.ShowC2onMainCheck = True
+            Classic2_GroupBox.Visible = True
+        Else
+            ProgramMain.Classic2GroupBox.Visible = False
+            My.Settings.ShowC2onMainCheck = False
+        End If
+    End Sub
+    ''' <summary>
     ''' Controller 3 appears on the main screen only when it has been added (AddThirdClassic_Check)
     ''' and this box is ticked. If either is false, it is hidden there and false is saved, whichever
     ''' of the two caused it.

@@ -54,7 +54,7 @@ Partial Public Class ProgramMain
         TWatts7 = 0
 
 
-        ConextGroupBox1.Visible = True
+        ConextGroupBox1.Visible = My.Settings.AddConextCheckbox
 
 
         Classic1_Ip = My.Settings.Classic1IP
@@ -69,6 +69,9 @@ Partial Public Class ProgramMain
         ExceptionMessage2 = ""
         ExceptionMessage3 = ""
         ExceptionMessage4 = ""
+        ExceptionMessage5 = ""
+        ExceptionMessage6 = ""
+        ExceptionMessage7 = ""
         ExceptionMessageOb = ""
         ExceptionMessageConext = ""
 

@@ -385,6 +385,7 @@ Partial Class TabedDatamain
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.MainTabControl1.Controls.Add(Me.ClassicMainTabPage1)
+        Me.MainTabControl1.DrawMode = System.Windows.Forms.TabDrawMode.OwnerDrawFixed
         Me.MainTabControl1.Controls.Add(Me.OutbackMainTabPage2)
         Me.MainTabControl1.ItemSize = New System.Drawing.Size(127, 19)
         Me.MainTabControl1.Location = New System.Drawing.Point(0, 46)
@@ -479,6 +480,7 @@ Partial Class TabedDatamain
         Me.ClassicFeildTabControl1.Controls.Add(Me.ClassicBasiclInfoTab)
         Me.ClassicFeildTabControl1.Controls.Add(Me.ClassicStatusTab)
         Me.ClassicFeildTabControl1.Controls.Add(Me.ClassicSettingsTab)
+        Me.ClassicFeildTabControl1.DrawMode = System.Windows.Forms.TabDrawMode.OwnerDrawFixed
         Me.ClassicFeildTabControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ClassicFeildTabControl1.Location = New System.Drawing.Point(0, 44)
         Me.ClassicFeildTabControl1.Margin = New System.Windows.Forms.Padding(0)
@@ -778,6 +780,7 @@ Partial Class TabedDatamain
         Me.AxsDataTabControl1.Controls.Add(Me.Block8TabPage)
         Me.AxsDataTabControl1.Controls.Add(Me.Block9TabPage)
         Me.AxsDataTabControl1.Controls.Add(Me.Block10TabPage)
+        Me.AxsDataTabControl1.DrawMode = System.Windows.Forms.TabDrawMode.OwnerDrawFixed
         Me.AxsDataTabControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AxsDataTabControl1.Location = New System.Drawing.Point(0, 44)
         Me.AxsDataTabControl1.Margin = New System.Windows.Forms.Padding(0, 0, 0, 3)

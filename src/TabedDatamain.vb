@@ -444,11 +444,11 @@ Partial Public Class TabedDatamain
     End Sub
 
     ''' <summary>
-    ''' Draws each tab header of MainTabControl1. The selected tab is bold and blue; the others use
+    ''' Draws each tab header of the three tab controls. The selected tab is bold and blue; the others use
     ''' the control font in black. Text starts at the top-left corner of the tab rectangle and is
     ''' not centred.
     ''' </summary>
-    Private Sub MainTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles MainTabControl1.DrawItem
+    Private Sub MainTabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles MainTabControl1.DrawItem, AxsDataTabControl1.DrawItem, ClassicFeildTabControl1.DrawItem
         Dim tc As TabControl = sender
         Dim tg As Graphics = e.Graphics
         Dim tf As Font
@@ -462,6 +462,39 @@ Partial Public Class TabedDatamain
             tb = New SolidBrush(Color.Blue)
         End If
         tg.DrawString(tc.TabPages(e.Index).Text, tf, tb, tr)
+    End Sub
+
+    ''' <summary>Opens Basic Setup at the AXS address; the AXS connection is closed first, as the menu does.</summary>
+    Private Sub AxsIpSettingsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AxsIpSettingsButton.Click
+        DisconnectAXS()
+        mainAXSconnected = False
+        MainSettings.Show()
+        MainSettings.BringToFront()
+        MainSettings.OutbackAXSIPTextBox.Select()
+    End Sub
+
+    Private Sub ButtonGetAxsBlockInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGetAxsBlockInfo.Click
+        Cursor.Current = Cursors.WaitCursor
+        GetAxsBlocks()
+        AxsErrorLabel1.Text = ExceptionMessageAXS
+        AxsDataTabControl1.SelectedIndex = 0
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub ButtonGetActiveAxsTabfields_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGetActiveAxsTabfields.Click
+        Cursor.Current = Cursors.WaitCursor
+        GetActiveAXSTabfields()
+    End Sub
+
+    ''' <summary>Reads every block found, up to the ten block tabs, stopping at a failed read.</summary>
+    Private Sub ButtonUpdateAllAxsfields_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdateAllAxsfields.Click
+        Cursor.Current = Cursors.WaitCursor
+        GetAxsBlocks()
+        For i = 0 To Math.Min(GetfieldData.aryBlockDatafields.Count, 10) - 1
+            If GetFieldDataClass.GetfieldData(i, GetfieldData.aryBlockDatafields(i).StartAddress, GetfieldData.aryBlockDatafields(i).fieldsInBlock) = -1 Then Exit For
+        Next
+        AxsErrorLabel1.Text = ExceptionMessageAXS
+        Cursor.Current = Cursors.Default
     End Sub
 
 End Class

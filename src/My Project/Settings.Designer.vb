@@ -2355,6 +2355,18 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property ClassicTempSelect() As Integer
+            Get
+                Return CType(Me("ClassicTempSelect"),Integer)
+            End Get
+            Set
+                Me("ClassicTempSelect") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("201")>  _
         Public Property ConextComBxMbAddress() As String
             Get

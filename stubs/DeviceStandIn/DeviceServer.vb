@@ -15,6 +15,7 @@ Public Class DeviceServer
     ''' <summary>Every write, in order, as "unit address value".</summary>
     Public ReadOnly Writes As New ConcurrentQueue(Of String)
     Private ReadOnly listener As TcpListener
+    Private ReadOnly clients As New ConcurrentDictionary(Of TcpClient, Boolean)
 
     Public Sub New(ByVal port As Integer)
         listener = New TcpListener(IPAddress.Loopback, port)
@@ -52,6 +53,7 @@ Public Class DeviceServer
         Try
             Do
                 Dim client As TcpClient = listener.AcceptTcpClient()
+                clients(client) = True
                 Dim t As New Thread(Sub() Serve(client)) With {.IsBackground = True}
                 t.Start()
             Loop
@@ -79,8 +81,10 @@ Public Class DeviceServer
                     stream.Write(frame, 0, frame.Length)
                 Loop
             Catch ex As IOException
+            Catch ex As ObjectDisposedException
             End Try
         End Using
+        clients.TryRemove(client, Nothing)
     End Sub
 
     Private Function Answer(ByVal unit As Byte, ByVal pdu As Byte()) As Byte()
@@ -130,7 +134,11 @@ Public Class DeviceServer
         Return buffer
     End Function
 
+    ''' <summary>Stops listening and closes every open connection, as a device that is switched off.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         listener.Stop()
+        For Each c As TcpClient In clients.Keys
+            c.Close()
+        Next
     End Sub
 End Class
