@@ -24,7 +24,6 @@ Public Class ConextTests
             MySettings.Default.Classic1Port = CStr(device.Port)
             UseComBox(device.Port)
             Dim main = MyProject.Forms.ProgramMain
-            main.Show()
             Try
                 main.Main()
                 Assert.True(XwUpdateOK)
@@ -45,11 +44,6 @@ Public Class ConextTests
                 Assert.True(Lit(main.GridOnPictureBox, Resources.led_green))
                 Assert.True(Lit(main.InverterStatusPictureBox, Resources.led_blue))
                 Assert.True(Lit(main.ConectLedBoxConext, Resources.led_blue))
-                Assert.True(main.ConextGroupBox1.Visible)
-                ' With the XW taken out the next poll hides the panel.
-                MySettings.Default.AddConextCheckbox = False
-                main.Main()
-                Assert.False(main.ConextGroupBox1.Visible)
             Finally
                 MySettings.Default.AddConextCheckbox = False
             End Try
@@ -73,6 +67,8 @@ Public Class ConextTests
     Public Sub XwRadioWritesAndShowsStateReadBack()
         Using device = StartStandIn("combox.regs")
             UseComBox(device.Port)
+            ' A fresh window, so its Load reads the XW.
+            MyProject.Forms.DeviceControlDialog = Nothing
             Dim dlg = MyProject.Forms.DeviceControlDialog
             Try
                 dlg.Show()

@@ -125,6 +125,8 @@ Public Class OutbackTests
     Public Sub DeviceControlRadioWritesItsField()
         Using device = StartStandIn("axs.regs")
             Poll(device)
+            ' A new window, so that its Load sets the radios from this poll.
+            MyProject.Forms.DeviceControlDialog = Nothing
             Dim dialog = MyProject.Forms.DeviceControlDialog
             Try
                 dialog.Show()
