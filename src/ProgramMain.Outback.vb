@@ -10,9 +10,10 @@ Partial Public Class ProgramMain
     Private ReadOnly ObModes() As String = {"Off", "Searching", "Inverting", "Charging", "Silent", "Float", "EQ", "Charger Off", "Support", "Selling", "Pass Thru", "", "", "", "Offsetting"}
 
     ''' <summary>
-    ''' Reads the AXS port: block 2 (gateway, the AXS temperature probe), block 3 (system control,
-    ''' read by the Device Control radios) and block 5 (FX real time), fills the Outback panel and
-    ''' OutbackfieldsWebData(0), then runs the auto functions that are switched on.
+    ''' Reads the AXS port: blocks 2, 3 and 5 (items 1, 2 and 4 of aryBlockDatafields: gateway with
+    ''' the AXS temperature probe, system control for the Device Control radios, FX real time),
+    ''' fills the Outback panel and OutbackfieldsWebData(0), then runs the auto functions that are
+    ''' switched on.
     ''' </summary>
     Friend Sub GetOutbackData()
         ' The LED stays yellow unless every block is read.

@@ -73,23 +73,30 @@ Public Class ClassicControlTests
                                                End Sub) With {.IsBackground = True}
             answer.Start()
             Dim logs = MyProject.Forms.ClearClassicLogs1
+            Dim pw As Integer
             Dim clicker As New Timer With {.Interval = 50}
             AddHandler clicker.Tick, Sub()
                                          If Not logs.Visible Then Exit Sub
                                          clicker.Stop()
-                                         Assert.Equal(12345, logs.CCL_PW)
+                                         pw = logs.CCL_PW
                                          logs.ClearLogsCat3Button3.PerformClick()
                                          logs.Close()
                                      End Sub
             Dim dlg = MyProject.Forms.DeviceControlDialog
             Try
                 dlg.Show()
+                ' Lets the new window settle, as it has before a person can click.
+                Dim settled = Now.AddMilliseconds(300)
+                Do While Now < settled
+                    Application.DoEvents()
+                Loop
                 clicker.Start()
                 dlg.C1ClearLog4354Button.PerformClick()
             Finally
                 clicker.Dispose()
                 dlg.Close()
             End Try
+            Assert.Equal(12345, pw)
             Assert.Equal({"0 20491 0", "0 20492 12345", "0 4353 32771", "0 4353 16387"}, device.Writes.ToArray())
             Assert.Contains("Shed Clear Classic Log 4354.3  Successful", logs.InfoBottomTextLabel2.Text)
         End Using

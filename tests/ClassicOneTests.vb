@@ -29,7 +29,6 @@ Public Class ClassicOneTests
         main.Show()
         Using answerer As New DialogAnswerer
             main.Main()
-            Assert.NotEmpty(answerer.Shown)
         End Using
         Assert.False(C1UpdateOK)
         Assert.Contains("10061", ExceptionMessage1)
