@@ -58,6 +58,7 @@ Partial Public Class ProgramMain
         End If
         Message = ""
         Watts = Regs(17)
+        If n >= 6 Then ClassicTempFunctions(n)
         If Not Shown Then Exit Sub
 
         Dim T = Sub(Item As String, Text As String) C(Item).Text = Text

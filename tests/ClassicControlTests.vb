@@ -148,17 +148,17 @@ Public Class ClassicControlTests
         Try
             s.AutoUseC6Aux1HiTempCheck = True
             s.C6Auto1HiTempHiNumUpDn = 20
+            s.AddSixthClassic_Check = True
             Using device = StartStandIn("classic.regs")
+                ' The stand-in's battery is at 25.0 C, above the 20 C band: the poll of unit 6 turns aux 1 on.
                 Classic6_Ip = "127.0.0.1"
                 Classic6_Port = CStr(device.Port)
                 Classic6_Serial = "12345"
-                ReDim ReturnedRegisters6(150)
-                ReturnedRegisters6(30) = 250
-                ReturnedRegisters6(63) = 4161
-                MyProject.Forms.ProgramMain.ClassicTempFunctions(6)
+                MyProject.Forms.ProgramMain.GetOtherClassics()
                 Assert.Equal({"0 4164 4225"}, AuxWrites(device))
             End Using
         Finally
+            s.AddSixthClassic_Check = False
             s.AutoUseC6Aux1HiTempCheck = False
             s.C6Auto1HiTempHiNumUpDn = 0
             ReDim ReturnedRegisters6(150)

@@ -18,14 +18,12 @@ Public Class OutbackTests
         With MySettings.Default
             .AddOutbackAXSCheckBox = False : .AutoAcUseAutoOnOffCheck = False : .AutoChargeOnChec = False
         End With
+        DisconnectAXS()
+        mainAXSconnected = False
     End Sub
 
     ' One poll of the added devices, against the stand-in.
     Private Function Poll(device As DeviceServer) As ProgramMain
-        If AXS_Port <> CStr(device.Port) Then
-            DisconnectAXS()
-            mainAXSconnected = False
-        End If
         AXS_Ip = "127.0.0.1"
         AXS_Port = CStr(device.Port)
         Dim main = MyProject.Forms.ProgramMain
