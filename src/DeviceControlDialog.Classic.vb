@@ -6,6 +6,8 @@ Partial Public Class DeviceControlDialog
     ''' the Outback and XW controls when those are added, and only then lets the handlers write.
     ''' </summary>
     Private Sub DeviceControlDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono shrinks an auto-sized form that scrolls to a few pixels wide; it keeps its designed size.
+        AutoSize = False
         Dim Added() As Boolean = {True, My.Settings.AddSecondClassic_Check, My.Settings.AddThirdClassic_Check, My.Settings.AddFourthClassic_Check, My.Settings.AddFifthClassic_Check, My.Settings.AddSixthClassic_Check, My.Settings.AddSeventhClassic_Check}
         For Unit As Integer = 1 To 7
             If Added(Unit - 1) Then
