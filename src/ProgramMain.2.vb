@@ -13,21 +13,26 @@ Partial Public Class ProgramMain
         Main()
     End Sub
 
-    ''' <summary>
-    ''' Reads Classic 1: index n of ReturnedRegisters1 is register 4102+n (wire address 4101+n),
-    ''' and with a WhizBang Jr index n of ReturnedRegistersWBJR1 is register 4362+n.
-    ''' </summary>
     Friend Sub GetClassic1Data()
-        ipAddress = Classic1_Ip
-        tcpPort = CInt(Val(Classic1_Port))
+        ReadClassic(Classic1_Ip, Classic1_Port, My.Settings.CL1WbJrInst, ReturnedRegisters1, ReturnedRegistersWBJR1, ExceptionMessage1)
+    End Sub
+
+    ''' <summary>
+    ''' Reads one Classic into the unit's own fields, passed in by the caller: index n of Regs is
+    ''' register 4102+n (wire address 4101+n), and with a WhizBang Jr index n of WbRegs is
+    ''' register 4362+n.
+    ''' </summary>
+    Friend Sub ReadClassic(ByVal Ip As String, ByVal Port As String, ByVal WbJr As Boolean, ByRef Regs As Integer(), ByVal WbRegs As UInt16(), ByRef Message As String)
+        ipAddress = Ip
+        tcpPort = CInt(Val(Port))
         ReadRegisterValues(4101, 64)
         ' A read that failed before the array was reset counts as failed too.
         If ExceptionMessage <> "" Then ReDim ReturnedRegisters(150)
-        ReturnedRegisters1 = ReturnedRegisters
-        ExceptionMessage1 = ExceptionMessage
-        If My.Settings.CL1WbJrInst And ExceptionMessage = "" Then
+        Regs = ReturnedRegisters
+        Message = ExceptionMessage
+        If WbJr And ExceptionMessage = "" Then
             ReadRegisterValues(4361, 19)
-            If ExceptionMessage = "" Then System.Array.Copy(responseData, ReturnedRegistersWBJR1, responseData.Length)
+            If ExceptionMessage = "" Then System.Array.Copy(responseData, WbRegs, responseData.Length)
         End If
     End Sub
 

@@ -31,24 +31,15 @@ Partial Public Class ProgramMain
     End Sub
 
     ''' <summary>
-    ''' Reads Classic unit n into that unit's own fields, passed in by the caller, and, when the unit
-    ''' is shown, fills its panel (controls named C#..., # being n) as Clasic1UpDate fills unit 1's.
+    ''' Reads Classic unit n with ReadClassic, as GetClassic1Data reads unit 1, and, when the unit is
+    ''' shown, fills its panel (controls named C#..., # being n) as Clasic1UpDate fills unit 1's.
     ''' </summary>
     Private Sub GetClassicData(ByVal n As Integer, ByVal Ip As String, ByVal Port As String, ByVal UnitName As String, ByVal WbJr As Boolean, ByVal Shown As Boolean, ByRef Regs As Integer(), ByVal WbRegs As UInt16(), ByRef Message As String, ByRef UpdateOK As Boolean, ByRef Watts As Integer)
         Dim C = Function(Item As String) Controls.Find(Item.Replace("#", CStr(n)), True)(0)
         Dim Led = Sub(Item As String, Pic As Image) CType(C(Item), PictureBox).Image = Pic
         ' Yellow while polling; it turns blue only after a good read.
         Led("ConectLedBox#", My.Resources.led_yellow)
-        ipAddress = Ip
-        tcpPort = CInt(Val(Port))
-        ReadRegisterValues(4101, 64)
-        If ExceptionMessage <> "" Then ReDim ReturnedRegisters(150)
-        Regs = ReturnedRegisters
-        Message = ExceptionMessage
-        If WbJr And ExceptionMessage = "" Then
-            ReadRegisterValues(4361, 19)
-            If ExceptionMessage = "" Then System.Array.Copy(responseData, WbRegs, responseData.Length)
-        End If
+        ReadClassic(Ip, Port, WbJr, Regs, WbRegs, Message)
         ' The same failure test as unit 1: a length of 151 or 0 is a failed read.
         UpdateOK = Not (Regs.Length = 151 Or Regs.Length = 0)
         If Not UpdateOK Then
