@@ -87,9 +87,7 @@ Public Class ClassicControlTests
                 dlg.Show()
                 ' Lets the new window settle, as it has before a person can click.
                 Dim settled = Now.AddMilliseconds(300)
-                Do While Now < settled
-                    Application.DoEvents()
-                Loop
+                WaitFor(Function() Now >= settled)
                 clicker.Start()
                 dlg.C1ClearLog4354Button.PerformClick()
             Finally
@@ -126,10 +124,7 @@ Public Class ClassicControlTests
                 device.SetRegister(0, 4370, CUShort(65536 - 300))
                 main.Main()
                 Assert.Single(AuxWrites(device))
-                Dim until = Now.AddSeconds(5)
-                Do Until Aux1DelayOff_TimeUp Or Now > until
-                    Application.DoEvents()
-                Loop
+                WaitFor(Function() Aux1DelayOff_TimeUp)
                 main.Main()
                 Assert.Equal({"0 4164 4225", "0 4164 4097"}, AuxWrites(device))
             End Using

@@ -106,11 +106,7 @@ Public Class ConextTests
                 ' No PV, 1250 W load and 52.4 V: the first poll only starts the delay.
                 MyProject.Forms.ProgramMain.GetConextXwData()
                 Assert.Empty(device.Writes)
-                Dim until = Now.AddSeconds(5)
-                Do Until XwAutoGridTime1_TimeUp Or Now > until
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(10)
-                Loop
+                WaitFor(Function() XwAutoGridTime1_TimeUp)
                 MyProject.Forms.ProgramMain.GetConextXwData()
                 Assert.Equal({"10 391 0"}, device.Writes.ToArray())
             Finally

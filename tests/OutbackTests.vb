@@ -32,15 +32,6 @@ Public Class OutbackTests
         Return main
     End Function
 
-    ' Runs the message loop, so the program's timers tick, until the condition holds (at most 5 s).
-    Private Sub WaitFor(cond As Func(Of Boolean))
-        Dim t = Now.AddSeconds(5)
-        Do Until cond() Or Now > t
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub PollFillsOutbackPanel()
         Using device = StartStandIn("axs.regs")

@@ -26,6 +26,15 @@ Friend Module TestSupport
         Return port
     End Function
 
+    ''' <summary>Runs the message loop, so the program's timers tick, until the condition holds (at most 5 s).</summary>
+    Friend Sub WaitFor(ByVal cond As Func(Of Boolean))
+        Dim until = Now.AddSeconds(5)
+        Do Until cond() Or Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
     ''' <summary>
     ''' Answers every dialog the program shows while it is open (OK, or Yes to a question) and
     ''' counts them, so a poll that reports an error does not wait for a person.
