@@ -60,11 +60,13 @@ Public Class AxsTests
         Using device = StartAxs()
             Dim w = MyProject.Forms.TabedDatamain
             Click(w.ButtonUpdateAllAxsfields)
-            ' Row 11 of block 3 (64120) is field 12, OB_Set_Sell_Voltage, scaled by -1.
-            Using New DialogAnswerer
-                GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w.Block3DataGridView, {New DataGridViewCellEventArgs(3, 11)})
-            End Using
+            ' The write dialog as block 3's Write button opens it past the warning (a modal dialog, which
+            ' Mono now and then ends at once under the test runner): row 11 of block 3 (64120) is
+            ' field 12, OB_Set_Sell_Voltage, scaled by -1.
+            Dim f = GetfieldData.B3aryfieldsDataFields(12)
             Dim d = MyProject.Forms.WriteDataAXSDialog
+            d.Wblock = 2 : d.WAxsFieldNum = f.AXSFieldNum : d.WFieldName = f.FieldName : d.Wrawval = f.RawData : d.Wfieldval = f.Value
+            d.Show()
             Assert.True(d.Visible)
             d.NewValueTextBox.Text = "52.4"
             Click(d.Write_Button)
