@@ -31,7 +31,7 @@ Public Class HelpMenu
     ''' </summary>
     Private Sub MainMenu_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
 
-        Me.Close()
+        If Not Me.Disposing Then Me.Close()
 
     End Sub
 #End Region

@@ -26,7 +26,7 @@ Public Class MainMenu
     ''' Clicking anywhere outside the menu takes focus away and dismisses it.
     ''' </summary>
     Private Sub MainMenu_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.LostFocus
-        Me.Close()
+        If Not Me.Disposing Then Me.Close()
 
 
     End Sub

@@ -800,7 +800,7 @@ Partial Public Class MainSettings
                 ProgramMain.C5L2.Visible = False
             End If
 
-            If My.Settings.Cl4Show_A_out_Check = True Then
+            If My.Settings.Cl5Show_A_out_Check = True Then
                 ProgramMain.C5Data3.Visible = True
                 ProgramMain.C5L3.Visible = True
             Else
@@ -912,7 +912,7 @@ Partial Public Class MainSettings
                 ProgramMain.C6L2.Visible = False
             End If
 
-            If My.Settings.Cl4Show_A_out_Check = True Then
+            If My.Settings.Cl6Show_A_out_Check = True Then
                 ProgramMain.C6Data3.Visible = True
                 ProgramMain.C6L3.Visible = True
             Else

@@ -2,21 +2,37 @@ Partial Public Class MainSettings
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Restores the temperature radio chosen last time; unit 1's radio restores itself through its
-    ''' C1_Temp_Select binding.
+    ''' Restores the temperature radio chosen last time (unit 1's radio restores itself through its
+    ''' C1_Temp_Select binding), the Classic 6/7 options when ShowHide_6_7 is set, as
+    ''' Show6_7PictureBox's show branch does, and each device's settings group as its Add box says.
     ''' </summary>
     Private Sub MainSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If My.Settings.ClassicTempSelect > 1 Then CType(Controls.Find("C" & My.Settings.ClassicTempSelect & "_Temp_RadioButton", True)(0), RadioButton).Checked = True
+        If My.Settings.ShowHide_6_7 Then
+            For Each Option6_7 As Control In {AddSixthClassic_CheckBox, AddSeventhClassic_CheckBox, C6_Temp_RadioButton, C7_Temp_RadioButton, Show_TotalClassic_6_WattsCheck, Show_TotalClassic_7_WattsCheck}
+                Option6_7.Visible = True
+            Next
+        End If
+        For i = 0 To 7
+            SettingsGroups()(i).Visible = AddBoxes()(i).Checked
+        Next
     End Sub
+
+    Private Function AddBoxes() As CheckBox()
+        Return {AddSecondClassic_CheckBox, AddThirdClassic_CheckBox, AddFourthClassic_CheckBox, AddFifthClassic_CheckBox, AddSixthClassic_CheckBox, AddSeventhClassic_CheckBox, AddConextCheckBox, AddOutbackAXSCheckBox}
+    End Function
+
+    Private Function SettingsGroups() As GroupBox()
+        Return {Classic2_GroupBox, Classic3_GroupBox, Classic4_GroupBox, Classic5_GroupBox, Classic6_GroupBox, Classic7_GroupBox, SchneiderGroupBox, AXS_GroupBox}
+    End Function
 
     ''' <summary>
     ''' Each Add box shows or hides that device's settings group. Unticking it also hides the
     ''' device's panel on the main window; ticking leaves that to OK and the show boxes.
     ''' </summary>
     Private Sub AddDevice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddSecondClassic_CheckBox.CheckedChanged, AddThirdClassic_CheckBox.CheckedChanged, AddFourthClassic_CheckBox.CheckedChanged, AddFifthClassic_CheckBox.CheckedChanged, AddSixthClassic_CheckBox.CheckedChanged, AddSeventhClassic_CheckBox.CheckedChanged, AddConextCheckBox.CheckedChanged, AddOutbackAXSCheckBox.CheckedChanged
-        Dim i = Array.IndexOf({AddSecondClassic_CheckBox, AddThirdClassic_CheckBox, AddFourthClassic_CheckBox, AddFifthClassic_CheckBox, AddSixthClassic_CheckBox, AddSeventhClassic_CheckBox, AddConextCheckBox, AddOutbackAXSCheckBox}, sender)
-        Dim Groups = {Classic2_GroupBox, Classic3_GroupBox, Classic4_GroupBox, Classic5_GroupBox, Classic6_GroupBox, Classic7_GroupBox, SchneiderGroupBox, AXS_GroupBox}
-        Groups(i).Visible = sender.Checked
+        Dim i = Array.IndexOf(AddBoxes(), sender)
+        SettingsGroups()(i).Visible = sender.Checked
         If Not sender.Checked Then
             With ProgramMain
                 Dim Panels = {.Classic2GroupBox, .Classic3GroupBox, .Classic4GroupBox, .Classic5GroupBox, .Classic6GroupBox, .Classic7GroupBox, .ConextGroupBox1, .OutbackGroupBox1}

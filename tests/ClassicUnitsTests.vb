@@ -59,6 +59,33 @@ Public Class ClassicUnitsTests
     End Sub
 
     <Fact>
+    Public Sub BasicSetupOpensAsSavedAndOkShowsClassic5AmpsOut()
+        Dim S = MySettings.Default
+        Dim main = MyProject.Forms.ProgramMain
+        Try
+            S.AddSecondClassic_Check = False : S.AddFourthClassic_Check = True : S.AddFifthClassic_Check = True
+            S.ShowC4onMainCheck = True : S.ShowC5onMainCheck = True : S.ShowHide_6_7 = True
+            S.Cl4Show_A_out_Check = False : S.Cl5Show_A_out_Check = True
+            main.Show()
+            MyProject.Forms.MainSettings = Nothing
+            Dim form = MyProject.Forms.MainSettings
+            form.Show()
+            Assert.True(form.Classic4_GroupBox.Visible)
+            Assert.True(form.Classic5_GroupBox.Visible)
+            Assert.False(form.Classic2_GroupBox.Visible)
+            Assert.False(form.AXS_GroupBox.Visible)
+            Assert.True(form.AddSixthClassic_CheckBox.Visible)
+            Assert.True(form.Show_TotalClassic_7_WattsCheck.Visible)
+            form.OK_Button.PerformClick()
+            Assert.True(main.C5Data3.Visible)
+            Assert.False(main.C4Data3.Visible)
+        Finally
+            S.AddFourthClassic_Check = False : S.AddFifthClassic_Check = False : S.ShowHide_6_7 = False
+            S.ShowC4onMainCheck = False : S.ShowC5onMainCheck = False
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TestIpButtonShowsUnitDetails()
         Dim S = MySettings.Default
         Dim OldIp = S.Classic4_Ip, OldPort = S.Classic4_Port
