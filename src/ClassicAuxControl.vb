@@ -20,7 +20,7 @@ Module ClassicAuxControl
     ''' <summary>
     ''' Writes Mode to one aux of a unit: connect, unlock with the unit's serial, write 4165, disconnect.
     ''' Only that aux's mode bits change; the rest comes from the cached value. Returns the value
-    ''' written, or -1 with ClassicDllErrorText set.
+    ''' written, which the unit's cached 4165 then holds, or -1 with ClassicDllErrorText set.
     ''' </summary>
     Public Function WriteAux12ClassicValue(ByVal Unit As Integer, ByVal Mode As Integer, ByVal CachedValue As Integer, ByVal AuxNum As Integer) As Integer
         Dim Shift As Integer = If(AuxNum = 1, 6, 14)
@@ -31,6 +31,7 @@ Module ClassicAuxControl
         If SetWritePasWrdClassic(Conn(3)) <> 1 Then Return -1
         Dim Ret As Integer = WriteClassicRegister(4164, NewValue)
         If Ret <> 1 Then ClassicDllErrorText = " Error: Writing Aux To Classic " & Unit & vbCr & GetLastCProgramError()
+        If Ret = 1 Then ClassicRegisters(Unit)(63) = NewValue
         DisconnectClassic()
         Return If(Ret = 1, NewValue, -1)
     End Function

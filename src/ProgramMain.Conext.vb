@@ -36,7 +36,7 @@ Partial Public Class ProgramMain
         End With
         ConextGroupBox1.Text = My.Settings.ConextXw1Name & If(ConextGroupBox1.Width >= 160, "   IP :  " & My.Settings.ConextIP & ":" & My.Settings.ConextPort & "  , " & TimeOfDay.ToShortTimeString, "")
         ConectLedBoxConext.Image = My.Resources.led_blue
-        If My.Settings.XWUseAutoOffGridCheck And My.Settings.XWUseDisqualifySellCheckBox Then XwAutoGrid_CheckIf()
+        If My.Settings.XWUseAutoOffGridCheck And (My.Settings.XWUseDisqualifySellCheckBox Or My.Settings.XwUseAux1C1GridSellCheckBox Or My.Settings.XwUseAux1C2GridSellCheckBox) Then XwAutoGrid_CheckIf()
     End Sub
 
     ''' <summary>The Gen light shows the generator's readings.</summary>
@@ -56,12 +56,16 @@ Partial Public Class ProgramMain
     ''' off when PV is below XwAutoOffGridPVWattsUpDown and short of the load by
     ''' XwAutoOffGridWattsUpDown with the battery above XwAutoGridOffHighBatVUpDown (rule 3). A rule
     ''' must hold for its minutes on XwAutoGridTimer1 first; XwAutoCounter is the rule being timed.
+    ''' With "Use XW Plus" unticked, the grid control Classic's Aux 1 (Classic 1's, or Classic 2's)
+    ''' tells the grid state instead, Off being off the grid; each ticked Classic's Aux 1 goes On or
+    ''' Off with a decision.
     ''' </summary>
     Private Sub XwAutoGrid_CheckIf()
         Dim S = My.Settings, Rule As Short = 0, Minutes As Decimal = 0
         Dim PV As Decimal = TWatts1 + TWatts2 + TWatts3 + TWatts4 + TWatts5 + TWatts6 + TWatts7
+        Dim OffGrid As Boolean = If(S.XWUseDisqualifySellCheckBox, RegistersValuesConext(0).ACPriority = 0, AuxMode(ClassicRegisters(If(S.XwUseAux1C1GridSellCheckBox, 1, 2))(63), 1) = 0)
         With RegistersValuesConext(0)
-            If .ACPriority = 0 Then
+            If OffGrid Then
                 If PV - .LoadAcW > S.XwAutoOnGridWattsUpDown And .BatteryV > S.XwAutoOnHighBatVUpDown Then
                     Rule = 1 : Minutes = S.XwAutoOnGridTimerUpDown
                 ElseIf .GridVoltIN > 210 And .BatteryV < S.XwAutoOnLowBatVUpDown Then
@@ -82,7 +86,9 @@ Partial Public Class ProgramMain
             End If
         End If
         If Rule <> 0 And XwAutoGridTime1_TimeUp Then
-            GetConextData.XwWriteNewSingleValue(389 + 2, If(Rule = 3, 0, 1))
+            If S.XWUseDisqualifySellCheckBox Then GetConextData.XwWriteNewSingleValue(389 + 2, If(Rule = 3, 0, 1))
+            If S.XwUseAux1C1GridSellCheckBox Then SetAuxMode(1, 1, If(Rule = 3, 0, 2), ReturnedRegisters1(63) And &HFFFF)
+            If S.XwUseAux1C2GridSellCheckBox Then SetAuxMode(2, 1, If(Rule = 3, 0, 2), ReturnedRegisters2(63) And &HFFFF)
             XwAutoCounter = 0
         End If
     End Sub

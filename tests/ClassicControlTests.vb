@@ -29,6 +29,9 @@ Public Class ClassicControlTests
                 ' The serial goes to the unlock registers first, then aux 1 On (bits 6-7 = 2) to 4165.
                 Assert.Equal({"0 20491 0", "0 20492 12345", "0 4164 4225"}, device.Writes.ToArray())
                 Assert.Equal("Successfully Changed Value", dlg.C1ControlErrLabel.Text)
+                ' A second change keeps the first: aux 2 Auto (bits 14-15 = 1) on top of aux 1 On.
+                dlg.C1ControlAux2AutoRadio.Checked = True
+                Assert.Equal("0 4164 20609", device.Writes.Last())
                 dlg.OK_Button.PerformClick()
                 Assert.True(main.UpdateTimer1.Enabled)
                 main.UpdateTimer1.Stop()
@@ -37,6 +40,7 @@ Public Class ClassicControlTests
                 dlg = MyProject.Forms.DeviceControlDialog
                 dlg.Show()
                 Assert.True(dlg.C1ControlAux1OnRadio.Checked)
+                Assert.True(dlg.C1ControlAux2AutoRadio.Checked)
             Finally
                 dlg.Close()
             End Try
@@ -138,24 +142,32 @@ Public Class ClassicControlTests
     End Sub
 
     <Fact>
-    Public Sub Classic6HighBatteryTemperatureTurnsAux1On()
+    Public Sub Classic6HighBatteryTemperatureTurnsAux1OnAndSoundsTheAlarm()
         Dim s = MySettings.Default
         Try
             s.AutoUseC6Aux1HiTempCheck = True
             s.C6Auto1HiTempHiNumUpDn = 20
             s.AddSixthClassic_Check = True
-            Using device = StartStandIn("classic.regs")
+            s.C6UseBatWavCheck = True
+            s.C6WavBatTemUpDn = 20
+            s.C6BatWavFileTex = ""
+            C6UseBatWavTime = Date.MinValue
+            MyProject.Forms.MyDialogBoxForm.MyDialogBoxMsg = ""
+            Using device = StartStandIn("classic.regs"), answerer As New DialogAnswerer
                 ' The stand-in's battery is at 25.0 C, above the 20 C band: the poll of unit 6 turns aux 1 on.
                 Classic6_Ip = "127.0.0.1"
                 Classic6_Port = CStr(device.Port)
                 Classic6_Serial = "12345"
                 MyProject.Forms.ProgramMain.GetOtherClassics()
                 Assert.Equal({"0 4164 4225"}, AuxWrites(device))
+                ' The alarm above 20 C has no file: the program says so and goes on.
+                Assert.Contains("No Sound  File Specified", MyProject.Forms.MyDialogBoxForm.MyDialogBoxMsg)
             End Using
         Finally
             s.AddSixthClassic_Check = False
             s.AutoUseC6Aux1HiTempCheck = False
             s.C6Auto1HiTempHiNumUpDn = 0
+            s.C6UseBatWavCheck = False
             ReDim ReturnedRegisters6(150)
         End Try
     End Sub

@@ -1,6 +1,13 @@
 Imports ClassicStatus4_Plus.My
 
 Public Class ConextTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        With MySettings.Default
+            .AddConextCheckbox = False : .XWUseAutoOffGridCheck = False : .XWUseDisqualifySellCheckBox = False : .XwUseAux1C1GridSellCheckBox = False
+        End With
+    End Sub
 
     ''' <summary>True when the box shows the given light (compared by its middle pixel).</summary>
     Private Shared Function Lit(ByVal box As PictureBox, ByVal led As Drawing.Bitmap) As Boolean
@@ -15,6 +22,17 @@ Public Class ConextTests
         MySettings.Default.ConextXW1MbAddress = "10"
         MySettings.Default.ConextComBxMbAddress = "201"
         MySettings.Default.ConextCon_TimeOut = "10"
+    End Sub
+
+    ''' <summary>The XW auto grid on; going off the grid (rule 3) takes PV below PvWatts, short of the load by ShortWatts, for 60 ms.</summary>
+    Private Shared Sub UseAutoGrid(ByVal PvWatts As Integer, ByVal ShortWatts As Integer)
+        With MySettings.Default
+            .XWUseAutoOffGridCheck = True
+            .XwAutoOffGridPVWattsUpDown = PvWatts
+            .XwAutoOffGridWattsUpDown = ShortWatts
+            .XwAutoGridOffHighBatVUpDown = 50
+            .XwAutoOffGridTimerUpDown = 0.001D
+        End With
     End Sub
 
     <Fact>
@@ -93,27 +111,39 @@ Public Class ConextTests
     Public Sub AutoGridGoesOffGridAfterItsDelay()
         Using device = StartStandIn("combox.regs")
             UseComBox(device.Port)
-            With MySettings.Default
-                .XWUseAutoOffGridCheck = True
-                .XWUseDisqualifySellCheckBox = True
-                .XwAutoOffGridPVWattsUpDown = 100
-                .XwAutoOffGridWattsUpDown = 500
-                .XwAutoGridOffHighBatVUpDown = 50
-                .XwAutoOffGridTimerUpDown = 0.001D   ' 60 ms
-            End With
+            UseAutoGrid(100, 500)
+            MySettings.Default.XWUseDisqualifySellCheckBox = True
             TWatts1 = 0 : TWatts2 = 0 : TWatts3 = 0 : TWatts4 = 0 : TWatts5 = 0 : TWatts6 = 0 : TWatts7 = 0
-            Try
-                ' No PV, 1250 W load and 52.4 V: the first poll only starts the delay.
-                MyProject.Forms.ProgramMain.GetConextXwData()
-                Assert.Empty(device.Writes)
-                WaitFor(Function() XwAutoGridTime1_TimeUp)
-                MyProject.Forms.ProgramMain.GetConextXwData()
-                Assert.Equal({"10 391 0"}, device.Writes.ToArray())
-            Finally
-                MySettings.Default.XWUseAutoOffGridCheck = False
-                MySettings.Default.XWUseDisqualifySellCheckBox = False
-                MySettings.Default.AddConextCheckbox = False
-            End Try
+            ' No PV, 1250 W load and 52.4 V: the first poll only starts the delay.
+            MyProject.Forms.ProgramMain.GetConextXwData()
+            Assert.Empty(device.Writes)
+            WaitFor(Function() XwAutoGridTime1_TimeUp)
+            MyProject.Forms.ProgramMain.GetConextXwData()
+            Assert.Equal({"10 391 0"}, device.Writes.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AutoGridByClassic1Aux1GoesOffThenOn()
+        Using device = StartStandIn("classic.regs", "combox.regs")
+            MySettings.Default.Classic1IP = "127.0.0.1"
+            MySettings.Default.Classic1Port = CStr(device.Port)
+            Classic1_Serial = "12345"
+            UseComBox(device.Port)
+            UseAutoGrid(2000, 100)
+            With MySettings.Default
+                .XwUseAux1C1GridSellCheckBox = True
+                .XwAutoOnLowBatVUpDown = 60
+                .XwAutoOnTimerLowBatUpDown = 0
+            End With
+            Dim main = MyProject.Forms.ProgramMain
+            ' Aux 1 in Auto counts as on the grid: PV short of the 1250 W load starts rule 3's delay.
+            main.Main()
+            WaitFor(Function() XwAutoGridTime1_TimeUp)
+            main.GetConextXwData()
+            ' Aux 1 now Off is off the grid; the grid at 240.5 V and the battery below 60 V put it On again.
+            main.GetConextXwData()
+            Assert.Equal({"0 20491 0", "0 20492 12345", "0 4164 4097", "0 20491 0", "0 20492 12345", "0 4164 4225"}, device.Writes.ToArray())
         End Using
     End Sub
 
