@@ -127,7 +127,8 @@ Public Module AxsModule
 
     ''' <summary>
     ''' Writes a field of a block (0-based as in aryBlockDatafields) from text: a number as the grids
-    ''' show it, scaled (52.6 with a scale factor of -1 writes 526), or a string. 0, or -1 on failure.
+    ''' show it, scaled (52.6 with a scale factor of -1 writes 526), or a string. 0, or -1 on failure
+    ''' (text that is not a number, for a numeric field, writes nothing).
     ''' </summary>
     Public Function WriteFieldWithString(ByVal block As Integer, ByVal field As Integer, ByVal text As String) As Integer
         Try
@@ -140,6 +141,7 @@ Public Module AxsModule
                     regs(i) = CUShort(Asc(text(2 * i)) << 8 Or Asc(text(2 * i + 1)))
                 Next
             Else
+                If Not IsNumeric(text) Then ExceptionMessageAXS = "Error: Not A Number: " & text : Return -1
                 Dim raw = CLng(Math.Round(Val(text) / 10 ^ ScaleOf(d, ReadBlock(start)))) And &HFFFFFFFFL
                 regs(d.Size - 1) = CUShort(raw And &HFFFF)
                 If d.Size = 2 Then regs(0) = CUShort(raw >> 16)

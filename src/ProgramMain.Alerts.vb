@@ -7,16 +7,16 @@ Partial Public Class ProgramMain
     ''' </summary>
     Friend Sub SendEmailAlerts()
         CountMissedUpdates(C1UpdateOK, e_C1UpdateErrCt, My.Settings.e_C1NetUpErrorCheck, My.Settings.Classic1Name)
-        If My.Settings.e_C1LowBatteryCheck Then EmailSend.e_checkC1LowBat()
+        If C1UpdateOK And My.Settings.e_C1LowBatteryCheck Then EmailSend.e_checkC1LowBat()
         If My.Settings.AddSixthClassic_Check Then
             CountMissedUpdates(C6UpdateOK, e_C6UpdateErrCt, My.Settings.e_C6NetUpErrorCheck, My.Settings.Classic6_Name)
-            If My.Settings.e_C6LowBatteryCheck Then EmailSend.e_checkC6LowBat()
-            EmailSend.e_checkC6Temp()
+            If C6UpdateOK And My.Settings.e_C6LowBatteryCheck Then EmailSend.e_checkC6LowBat()
+            If C6UpdateOK Then EmailSend.e_checkC6Temp()
         End If
         If My.Settings.AddSeventhClassic_Check Then
             CountMissedUpdates(C7UpdateOK, e_C7UpdateErrCt, My.Settings.e_C7NetUpErrorCheck, My.Settings.Classic7_Name)
-            If My.Settings.e_C7LowBatteryCheck Then EmailSend.e_checkC7LowBat()
-            EmailSend.e_checkC7Temp()
+            If C7UpdateOK And My.Settings.e_C7LowBatteryCheck Then EmailSend.e_checkC7LowBat()
+            If C7UpdateOK Then EmailSend.e_checkC7Temp()
         End If
         If My.Settings.AddConextCheckbox Then
             CountMissedUpdates(XwUpdateOK, e_XwUpdateErrCt, My.Settings.e_XwNetUpErrorCheck, My.Settings.ConextXw1Name)

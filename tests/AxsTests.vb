@@ -68,6 +68,13 @@ Public Class AxsTests
             d.Wblock = 2 : d.WAxsFieldNum = f.AXSFieldNum : d.WFieldName = f.FieldName : d.Wrawval = f.RawData : d.Wfieldval = f.Value
             d.Show()
             Assert.True(d.Visible)
+            ' An entry that is not a number is refused and writes nothing.
+            d.NewValueTextBox.Text = ""
+            Using New DialogAnswerer
+                Click(d.Write_Button)
+            End Using
+            Assert.StartsWith("Error Writing AXS Field " & f.AXSFieldNum, MyProject.Forms.MyDialogBoxForm.MyDialogBoxMsg)
+            Assert.Empty(device.Writes)
             d.NewValueTextBox.Text = "52.4"
             Click(d.Write_Button)
             Assert.Contains("1 40502 524", device.Writes)

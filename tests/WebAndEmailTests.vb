@@ -33,7 +33,7 @@ Public Class WebAndEmailTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Smtp.Kill()
         Dim s = MySettings.Default
-        s.AddConextCheckbox = False : s.e_gridOutCheck = False : s.e_C1NetUpErrorCheck = False : s.WebPageMake = False
+        s.AddConextCheckbox = False : s.e_gridOutCheck = False : s.e_C1NetUpErrorCheck = False : s.e_C1LowBatteryCheck = False : s.WebPageMake = False
     End Sub
 
     ''' <summary>Waits a little for the server to print, then returns the mails with this subject.</summary>
@@ -82,7 +82,9 @@ Public Class WebAndEmailTests
         MySettings.Default.Classic1IP = "127.0.0.1"
         MySettings.Default.Classic1Port = CStr(FreePort())
         MySettings.Default.e_C1NetUpErrorCheck = True
-        e_C1UpdateErrCt = 0
+        MySettings.Default.e_C1LowBatteryCheck = True
+        MySettings.Default.e_C1LowBatteryVoltUpDn = 44
+        e_C1UpdateErrCt = 0 : e_C1LowBatCt = 0 : e_C1LowBat = False
         Using New DialogAnswerer
             For i = 1 To 9
                 MyProject.Forms.ProgramMain.Main()
@@ -92,6 +94,8 @@ Public Class WebAndEmailTests
             MyProject.Forms.ProgramMain.Main()
         End Using
         Assert.Equal(1, Mails(".*Network Communication Error"))
+        ' A unit that does not answer has no battery reading to mail.
+        Assert.Equal(0, Mails(".*Low Battery"))
     End Sub
 
     <Fact>
