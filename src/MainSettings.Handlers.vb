@@ -13,8 +13,9 @@ Partial Public Class MainSettings
                 Option6_7.Visible = True
             Next
         End If
+        Dim Adds = AddBoxes(), Groups = SettingsGroups()
         For i = 0 To 7
-            SettingsGroups()(i).Visible = AddBoxes()(i).Checked
+            Groups(i).Visible = Adds(i).Checked
         Next
     End Sub
 
