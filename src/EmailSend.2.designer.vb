@@ -679,6 +679,7 @@ Partial Class EmailSend
         Me.e_C6BatTmpUpDn.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.e_C6BatTmpUpDn.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.e_C6BatTmpUpDn.Location = New System.Drawing.Point(108, 68)
+        Me.e_C6BatTmpUpDn.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.e_C6BatTmpUpDn.Minimum = New Decimal(New Integer() {75, 0, 0, -2147483648})
         Me.e_C6BatTmpUpDn.Name = "e_C6BatTmpUpDn"
         Me.e_C6BatTmpUpDn.Size = New System.Drawing.Size(55, 20)
