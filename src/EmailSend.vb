@@ -40,12 +40,13 @@ Partial Public Class EmailSend
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Send test email
-        Dim mystrx As New MemoryStream(My.Resources.waitconnect)
-        Cursor.Current = New Cursor(mystrx)
-        e_mailSubject = "My Energy System Alert Test Email "
-        e_mailMessage = "Test Email, For: Energy System Alert"
-        e_mailSend(e_mailSubject, e_mailMessage)
-        Cursor.Current = Cursors.Default
+        Using mystrx As New MemoryStream(My.Resources.waitconnect), waitCursor As New Cursor(mystrx)
+            Cursor.Current = waitCursor
+            e_mailSubject = "My Energy System Alert Test Email "
+            e_mailMessage = "Test Email, For: Energy System Alert"
+            e_mailSend(e_mailSubject, e_mailMessage)
+            Cursor.Current = Cursors.Default
+        End Using
         ' Relies on e_mailSend clearing this value before it tries to send.
         If ExceptionMessageE_mail = "" Then
             MsgBox("Test Message Sent")
@@ -56,8 +57,8 @@ Partial Public Class EmailSend
     End Sub
 
     Friend Sub e_mailSend(ByVal emailSubject As String, ByVal emailMassage As String)
-        Dim message As Net.Mail.MailMessage
-        Dim smtp As Net.Mail.SmtpClient
+        Dim message As Net.Mail.MailMessage = Nothing
+        Dim smtp As Net.Mail.SmtpClient = Nothing
 
 
         ' Cleared first so that an empty value after the call means the send worked. The test
@@ -107,6 +108,9 @@ Partial Public Class EmailSend
             End If
 
             Exit Sub
+        Finally
+            If message IsNot Nothing Then message.Dispose()
+            If smtp IsNot Nothing Then smtp.Dispose()
         End Try
     End Sub
 
@@ -127,9 +131,9 @@ Partial Public Class EmailSend
         e_GridIn = ConextData.RegistersValuesConext(0).GridVoltIN
         Try
 
-            ' Once an outage is flagged and its delay has passed, each call sends one failure mail
-            ' until e_XwPowerOutCt reaches e_EmSendCtUpDn.
-            If e_PowerOut And Now > e_gridTimeOut And e_XwPowerOutCt < My.Settings.e_EmSendCtUpDn Then
+            ' Once an outage is flagged, its delay has passed and the grid is still down, each call
+            ' sends one failure mail until e_XwPowerOutCt reaches e_EmSendCtUpDn.
+            If e_PowerOut And e_GridIn <= 210 And Now > e_gridTimeOut And e_XwPowerOutCt < My.Settings.e_EmSendCtUpDn Then
                 e_XwPowerOutCt = e_XwPowerOutCt + 1
                 e_mailSend("Grid Power Failure   ", "Grid Power Failure   " & Now)
             ElseIf e_GridIn < 210 And e_PowerOut = False Then
@@ -137,7 +141,7 @@ Partial Public Class EmailSend
                 e_gridTimeOut = Now
                 e_gridTimeOut = e_gridTimeOut.AddMinutes(CDbl(My.Settings.e_GridOutDelayUpDn))
 
-            ElseIf e_GridIn > 210 And e_PowerOut And My.Settings.e_gridUpCheck Then
+            ElseIf e_GridIn > 210 And e_PowerOut And e_XwPowerOutCt > 0 And My.Settings.e_gridUpCheck Then
                 e_mailSend("Grid Power Back Up   ", "Grid Power Back Up   " & Now)
                 e_XwPowerOutCt = 0
                 e_PowerOut = False

@@ -33,7 +33,7 @@ Public Class WebAndEmailTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Smtp.Kill()
         Dim s = MySettings.Default
-        s.AddConextCheckbox = False : s.e_gridOutCheck = False : s.e_C1NetUpErrorCheck = False : s.e_C1LowBatteryCheck = False : s.WebPageMake = False
+        s.AddConextCheckbox = False : s.e_gridOutCheck = False : s.e_C1NetUpErrorCheck = False : s.e_C1LowBatteryCheck = False : s.WebPageMake = False : s.e_EmSendCtUpDn = 1 : s.e_gridUpCheck = False
     End Sub
 
     ''' <summary>Waits a little for the server to print, then returns the mails with this subject.</summary>
@@ -75,6 +75,18 @@ Public Class WebAndEmailTests
         main.SendEmailAlerts()
         main.SendEmailAlerts()
         Assert.Equal(1, Mails("Grid Power Failure"))
+        ' The grid comes back before the mail limit: one back-up mail, no more failure mails.
+        s.e_EmSendCtUpDn = 3 : s.e_gridUpCheck = True
+        ConextData.RegistersValuesConext(0).GridVoltIN = 240
+        main.SendEmailAlerts()
+        Assert.Equal(1, Mails("Grid Power Failure"))
+        Assert.Equal(1, Mails("Grid Power Back Up"))
+        ' A dip that ends within the delay mails nothing.
+        ConextData.RegistersValuesConext(0).GridVoltIN = 0
+        main.SendEmailAlerts()
+        ConextData.RegistersValuesConext(0).GridVoltIN = 240
+        main.SendEmailAlerts()
+        Assert.Equal(1, Mails("Grid Power Back Up"))
     End Sub
 
     <Fact>
