@@ -90,10 +90,10 @@ Module GlobalDeviceControl
             ' The DLL error text is read right after the call, before the dialog or disconnect
             ' runs.
             ErroText = GetLastCProgramError()
-            ' And does not short-circuit, so CDbl runs even when Ret is 1. A password that is not
-            ' numeric throws here and is handled by the Catch. A numeric password of 10 or less
-            ' that fails goes to the generic branch below.
-            If ((Ret <> 1)) And (CDbl(SnPasword) > 10) Then
+            ' AndAlso short-circuits, so CDbl runs only when Ret is not 1 and the password is
+            ' numeric. A failing password that is not numeric, or a numeric one of 10 or less,
+            ' goes to the generic branch below.
+            If ((Ret <> 1)) AndAlso IsNumeric(SnPasword) AndAlso (CDbl(SnPasword) > 10) Then
                 ' This appends to any existing error text, while the generic branch below replaces
                 ' it.
                 ClassicDllErrorText = ClassicDllErrorText + "Write Unlock Error, Check Password = " + SnPasword

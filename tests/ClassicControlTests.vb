@@ -49,12 +49,20 @@ Public Class ClassicControlTests
 
     <Fact>
     Public Sub FailedAuxWriteShowsErrorAndRestoresRadios()
-        Using device = StartStandIn("classic.regs")
-            PollClassic1(device)
-        End Using
         Dim dlg = MyProject.Forms.DeviceControlDialog
         Try
-            dlg.Show()
+            Using device = StartStandIn("classic.regs")
+                PollClassic1(device)
+                ' A serial that is not a number does not unlock the unit, so nothing is written.
+                Classic1_Serial = "none"
+                dlg.Show()
+                Using New DialogAnswerer
+                    dlg.C1ControlAux2AutoRadio.Checked = True
+                End Using
+                Assert.Empty(AuxWrites(device))
+                Assert.Contains("Write Unlock Error", dlg.C1ControlErrLabel.Text)
+                Assert.True(dlg.C1ControlAux2OffRadio.Checked)
+            End Using
             dlg.C1ControlAux2AutoRadio.Checked = True
             Assert.Contains("Error: Connecting To Classic", dlg.C1ControlErrLabel.Text)
             Assert.True(dlg.C1ControlAux2OffRadio.Checked)
