@@ -305,6 +305,8 @@ functionerror:
                     Exit Function
                 Case SocketError.Fault
                     ExceptionMessage = " Bad Ip Address? , ErrorCode  10014"
+                    Exit Function
+                Case SocketError.ConnectionRefused
                     ExceptionMessage = ipAddress & " Refused Connection On Port :" & tcpPort & " ErrorCode 10061"
                     Exit Function
                 Case SocketError.IsConnected
@@ -343,6 +345,8 @@ functionerror:
             MyDialogBoxForm.MyDialogBoxMsg = ExceptionMessage
             MyDialogBoxForm.MyDialogBoxType = 3
             Dim MyDialogBox As DialogResult = MyDialogBoxForm.ShowDialog()
+        Finally
+            If tcpClient IsNot Nothing Then tcpClient.Close()
         End Try
     End Function
 
