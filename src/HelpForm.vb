@@ -24,7 +24,7 @@ Public Class HelpForm
             End If
             '
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
