@@ -32,15 +32,15 @@ Public Class MainMenu
     End Sub
 
     Private Sub MenuClosePictureBox1_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuClosePictureBox1.MouseEnter
-        ' Hovering the close box turns the form's frame white. Leaving sets it to RoyalBlue, not
-        ' the Navy set in the designer.
+        ' Hovering the close box turns the form's frame white. Leaving puts back the Navy set in
+        ' the designer.
         Me.BackColor = Color.White
 
 
     End Sub
 
     Private Sub MenuClosePictureBox1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuClosePictureBox1.MouseLeave
-        Me.BackColor = Color.RoyalBlue
+        Me.BackColor = Color.Navy
 
     End Sub
     Private Sub MenuClosePictureBox1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuClosePictureBox1.MouseUp
