@@ -175,7 +175,6 @@ Module MakeWebPage
             ExceptionMessage = erString & " DirectoryNotFoundException :" & Environment.NewLine & DirNotExist.ToString
             MsgBox(erString & ":" & Environment.NewLine & DirNotExist.ToString)
         Catch objectDisposed As ObjectDisposedException
-            MsgBox(erString & ":" & Environment.NewLine & objectDisposed.ToString)
             ExceptionMessage = erString & " Methods were called after the stream was closed.  :" & Environment.NewLine & objectDisposed.ToString
             MsgBox(erString & ":" & Environment.NewLine & objectDisposed.ToString)
         Catch ioExcep As IOException
@@ -1049,7 +1048,7 @@ Module MakeWebPage
 
     ''' <summary>
     ''' Exceptions are caught here, so CreateWebData carries on and still writes the file with
-    ''' whatever part of this array was appended before the failure.
+    ''' whatever part of this array was appended before the failure, closed by a last item.
     ''' </summary>
     Public Sub getConextXw1WriteStr()
         Try
@@ -1100,6 +1099,7 @@ Module MakeWebPage
             JsString = JsString & StartQt & CStr(RegistersValuesConext(0).ACQualDuration) & EndQt
             JsString = JsString & StartQt & "NotUsed" & EndLine
         Catch ex As Exception
+            JsString = JsString & StartQt & "NotUsed" & EndLine
             ExceptionMessageConext = "Conext Error Exception occurred " + ex.ToString
             ' MsgBox is modal, so this update waits until the dialog is closed.
             MsgBox(ex.ToString)
@@ -1154,6 +1154,7 @@ Module MakeWebPage
             JsString = JsString & StartQt & CStr(RegistersValuesConext(1).ACQualDuration) & EndQt
             JsString = JsString & StartQt & "NotUsed" & EndLine
         Catch ex As Exception
+            JsString = JsString & StartQt & "NotUsed" & EndLine
             ExceptionMessageConext = "Conext Error Exception occurred " + ex.ToString
             MsgBox(ex.ToString)
         End Try
