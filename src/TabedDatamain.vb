@@ -48,12 +48,12 @@ Partial Public Class TabedDatamain
                     MyDialogBoxForm.MyDialogBoxType = 3
                     MyDialogBoxForm.ShowDialog()
                 End If
-            End If
 
-            ' tabIndex was lowered by one above, so for tabs 1 to 10 this reselects the tab the
-            ' user picked: tab 3 gives tabIndex 2, then SelectedIndex 3. It also runs after a
-            ' failed read.
-            AxsDataTabControl1.SelectedIndex = tabIndex + 1
+                ' tabIndex was lowered by one above, so for tabs 1 to 10 this reselects the tab the
+                ' user picked: tab 3 gives tabIndex 2, then SelectedIndex 3. It also runs after a
+                ' failed read.
+                AxsDataTabControl1.SelectedIndex = tabIndex + 1
+            End If
         Catch ex As Exception
             Cursor.Current = Cursors.Default
             ExceptionMessage = "Error occurred, ErrorCode: " & ex.Message
@@ -459,9 +459,14 @@ Partial Public Class TabedDatamain
         If tc.SelectedIndex = e.Index Then
             ' Each time the selected tab is drawn, a new bold Font is built from the control font.
             tf = New Font(tf, FontStyle.Bold)
+            tb.Dispose()
             tb = New SolidBrush(Color.Blue)
         End If
         tg.DrawString(tc.TabPages(e.Index).Text, tf, tb, tr)
+        tb.Dispose()
+        If tf IsNot tc.Font Then
+            tf.Dispose()
+        End If
     End Sub
 
     ''' <summary>Opens Basic Setup at the AXS address; the AXS connection is closed first, as the menu does.</summary>
