@@ -48,7 +48,7 @@ Public Class HelpMenu
     End Sub
 
     Private Sub MenuClosePictureBox1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuClosePictureBox1.MouseLeave
-        Me.BackColor = Color.RoyalBlue
+        Me.BackColor = Color.Navy
     End Sub
 
     Private Sub MenuClosePictureBox1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuClosePictureBox1.MouseUp
