@@ -1,4 +1,0 @@
-Partial Class EmailSend
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class MainSettings
-    Inherits System.Windows.Forms.Form
-
-End Class
