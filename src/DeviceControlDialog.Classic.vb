@@ -36,10 +36,10 @@ Partial Public Class DeviceControlDialog
     Private Sub C1ControlAuxRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1ControlAux1OffRadio.CheckedChanged, C1ControlAux1AutoRadio.CheckedChanged, C1ControlAux1OnRadio.CheckedChanged, C1ControlAux2OffRadio.CheckedChanged, C1ControlAux2AutoRadio.CheckedChanged
         If isInitialised Then
             If sender.Checked Then
-                Dim Dummy As Integer
+                Dim Ret As Integer
                 Dim Name As String = sender.Name
-                Dummy = WriteAux12ClassicValue(1, Array.IndexOf({"Off", "Auto", "On"}, Name.Substring(13, Name.Length - 18)), ReturnedRegisters1(63) And &HFFFF, Val(Name.Substring(12, 1)))
-                Select Case Dummy
+                Ret = WriteAux12ClassicValue(1, Array.IndexOf({"Off", "Auto", "On"}, Name.Substring(13, Name.Length - 18)), ReturnedRegisters1(63) And &HFFFF, Val(Name.Substring(12, 1)))
+                Select Case Ret
                     Case -1
                         C1ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False

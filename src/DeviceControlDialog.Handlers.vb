@@ -14,14 +14,14 @@ Partial Public Class DeviceControlDialog
             ' CheckedChanged fires on the radio being cleared as well as the one being set. Acting
             ' only on the newly checked radio gives exactly one write per user choice.
             If C1ControlAux2OnRadio.Checked Then
-                Dim Dummy As Integer
+                Dim Ret As Integer
                 ' The cached value at index 63 is passed masked to its low 16 bits, so only a
                 ' 16-bit register image reaches the write; a stored -1, for example, goes through
                 ' as &HFFFF (65535). It is the value from the last read, not a fresh one.
-                Dummy = WriteAux12ClassicValue(1, 2, ReturnedRegisters1(63) And &HFFFF, 2)
+                Ret = WriteAux12ClassicValue(1, 2, ReturnedRegisters1(63) And &HFFFF, 2)
                 ' Only -1 counts as failure; every other return, zero included, is reported as
                 ' success.
-                Select Case Dummy
+                Select Case Ret
                     Case -1
                         ' The DLL's own error text is shown in place of a generic message, so the
                         ' operator sees why the write failed.
@@ -49,11 +49,11 @@ Partial Public Class DeviceControlDialog
     Private Sub C2ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux1OffRadio.CheckedChanged
         If isInitialised Then
             If C2ControlAux1OffRadio.Checked Then
-                Dim Dummy As Integer
+                Dim Ret As Integer
                 ' Aux 1 and Aux 2 writes for a controller both start from the same cached index
                 ' 63, so both outputs are built from one shared value.
-                Dummy = WriteAux12ClassicValue(2, 0, ReturnedRegisters2(63) And &HFFFF, 1)
-                Select Case Dummy
+                Ret = WriteAux12ClassicValue(2, 0, ReturnedRegisters2(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C2ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -69,9 +69,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C2ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux1AutoRadio.CheckedChanged
         If isInitialised Then
             If C2ControlAux1AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(2, 1, ReturnedRegisters2(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(2, 1, ReturnedRegisters2(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C2ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -87,9 +87,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C2ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux1OnRadio.CheckedChanged
         If isInitialised Then
             If C2ControlAux1OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(2, 2, ReturnedRegisters2(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(2, 2, ReturnedRegisters2(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C2ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -105,9 +105,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C2ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux2OffRadio.CheckedChanged
         If isInitialised Then
             If C2ControlAux2OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(2, 0, ReturnedRegisters2(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(2, 0, ReturnedRegisters2(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C2ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -123,9 +123,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C2ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux2AutoRadio.CheckedChanged
         If isInitialised Then
             If C2ControlAux2AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(2, 1, ReturnedRegisters2(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(2, 1, ReturnedRegisters2(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C2ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -141,9 +141,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C2ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2ControlAux2OnRadio.CheckedChanged
         If isInitialised Then
             If C2ControlAux2OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(2, 2, ReturnedRegisters2(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(2, 2, ReturnedRegisters2(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C2ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -162,9 +162,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C3ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux1OffRadio.CheckedChanged
         If isInitialised Then
             If C3ControlAux1OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(3, 0, ReturnedRegisters3(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(3, 0, ReturnedRegisters3(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C3ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -180,9 +180,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C3ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux1AutoRadio.CheckedChanged
         If isInitialised Then
             If C3ControlAux1AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(3, 1, ReturnedRegisters3(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(3, 1, ReturnedRegisters3(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C3ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -198,9 +198,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C3ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux1OnRadio.CheckedChanged
         If isInitialised Then
             If C3ControlAux1OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(3, 2, ReturnedRegisters3(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(3, 2, ReturnedRegisters3(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C3ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -216,9 +216,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C3ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux2OffRadio.CheckedChanged
         If isInitialised Then
             If C3ControlAux2OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(3, 0, ReturnedRegisters3(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(3, 0, ReturnedRegisters3(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C3ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -234,9 +234,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C3ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux2AutoRadio.CheckedChanged
         If isInitialised Then
             If C3ControlAux2AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(3, 1, ReturnedRegisters3(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(3, 1, ReturnedRegisters3(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C3ControlErrLabel.Text = ClassicDllErrorText
                         isInitialised = False
@@ -252,9 +252,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C3ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ControlAux2OnRadio.CheckedChanged
         If isInitialised Then
             If C3ControlAux2OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(3, 2, ReturnedRegisters3(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(3, 2, ReturnedRegisters3(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         ' ClassicDLLErrorText differs from ClassicDllErrorText only in letter
                         ' case. VB identifiers are case-insensitive, so both names refer to the
@@ -276,9 +276,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C4ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C4ControlAux1OffRadio.CheckedChanged
         If isInitialised Then
             If C4ControlAux1OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(4, 0, ReturnedRegisters4(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(4, 0, ReturnedRegisters4(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C4ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -294,9 +294,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C4ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C4ControlAux1AutoRadio.CheckedChanged
         If isInitialised Then
             If C4ControlAux1AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(4, 1, ReturnedRegisters4(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(4, 1, ReturnedRegisters4(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C4ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -312,9 +312,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C4ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C4ControlAux1OnRadio.CheckedChanged
         If isInitialised Then
             If C4ControlAux1OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(4, 2, ReturnedRegisters4(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(4, 2, ReturnedRegisters4(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C4ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -330,9 +330,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C4ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C4ControlAux2OffRadio.CheckedChanged
         If isInitialised Then
             If C4ControlAux2OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(4, 0, ReturnedRegisters4(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(4, 0, ReturnedRegisters4(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C4ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -348,9 +348,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C4ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C4ControlAux2AutoRadio.CheckedChanged
         If isInitialised Then
             If C4ControlAux2AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(4, 1, ReturnedRegisters4(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(4, 1, ReturnedRegisters4(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C4ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -366,9 +366,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C4ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C4ControlAux2OnRadio.CheckedChanged
         If isInitialised Then
             If C4ControlAux2OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(4, 2, ReturnedRegisters4(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(4, 2, ReturnedRegisters4(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C4ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -387,9 +387,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C5ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C5ControlAux1OffRadio.CheckedChanged
         If isInitialised Then
             If C5ControlAux1OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(5, 0, ReturnedRegisters5(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(5, 0, ReturnedRegisters5(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C5ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -405,9 +405,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C5ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C5ControlAux1AutoRadio.CheckedChanged
         If isInitialised Then
             If C5ControlAux1AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(5, 1, ReturnedRegisters5(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(5, 1, ReturnedRegisters5(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C5ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -423,9 +423,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C5ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C5ControlAux1OnRadio.CheckedChanged
         If isInitialised Then
             If C5ControlAux1OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(5, 2, ReturnedRegisters5(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(5, 2, ReturnedRegisters5(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C5ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -441,9 +441,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C5ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C5ControlAux2OffRadio.CheckedChanged
         If isInitialised Then
             If C5ControlAux2OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(5, 0, ReturnedRegisters5(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(5, 0, ReturnedRegisters5(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C5ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -459,9 +459,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C5ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C5ControlAux2AutoRadio.CheckedChanged
         If isInitialised Then
             If C5ControlAux2AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(5, 1, ReturnedRegisters5(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(5, 1, ReturnedRegisters5(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C5ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -477,9 +477,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C5ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C5ControlAux2OnRadio.CheckedChanged
         If isInitialised Then
             If C5ControlAux2OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(5, 2, ReturnedRegisters5(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(5, 2, ReturnedRegisters5(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C5ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -498,9 +498,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C6ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C6ControlAux1OffRadio.CheckedChanged
         If isInitialised Then
             If C6ControlAux1OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(6, 0, ReturnedRegisters6(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(6, 0, ReturnedRegisters6(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C6ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -516,9 +516,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C6ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C6ControlAux1AutoRadio.CheckedChanged
         If isInitialised Then
             If C6ControlAux1AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(6, 1, ReturnedRegisters6(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(6, 1, ReturnedRegisters6(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C6ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -534,9 +534,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C6ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C6ControlAux1OnRadio.CheckedChanged
         If isInitialised Then
             If C6ControlAux1OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(6, 2, ReturnedRegisters6(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(6, 2, ReturnedRegisters6(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C6ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -552,9 +552,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C6ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C6ControlAux2OffRadio.CheckedChanged
         If isInitialised Then
             If C6ControlAux2OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(6, 0, ReturnedRegisters6(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(6, 0, ReturnedRegisters6(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C6ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -570,9 +570,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C6ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C6ControlAux2AutoRadio.CheckedChanged
         If isInitialised Then
             If C6ControlAux2AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(6, 1, ReturnedRegisters6(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(6, 1, ReturnedRegisters6(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C6ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -588,9 +588,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C6ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C6ControlAux2OnRadio.CheckedChanged
         If isInitialised Then
             If C6ControlAux2OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(6, 2, ReturnedRegisters6(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(6, 2, ReturnedRegisters6(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C6ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -609,9 +609,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C7ControlAux1OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C7ControlAux1OffRadio.CheckedChanged
         If isInitialised Then
             If C7ControlAux1OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(7, 0, ReturnedRegisters7(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(7, 0, ReturnedRegisters7(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C7ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -627,9 +627,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C7ControlAux1AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C7ControlAux1AutoRadio.CheckedChanged
         If isInitialised Then
             If C7ControlAux1AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(7, 1, ReturnedRegisters7(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(7, 1, ReturnedRegisters7(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C7ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -645,9 +645,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C7ControlAux1OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C7ControlAux1OnRadio.CheckedChanged
         If isInitialised Then
             If C7ControlAux1OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(7, 2, ReturnedRegisters7(63) And &HFFFF, 1)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(7, 2, ReturnedRegisters7(63) And &HFFFF, 1)
+                Select Case Ret
                     Case -1
                         C7ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -663,9 +663,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C7ControlAux2OffRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C7ControlAux2OffRadio.CheckedChanged
         If isInitialised Then
             If C7ControlAux2OffRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(7, 0, ReturnedRegisters7(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(7, 0, ReturnedRegisters7(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C7ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -681,9 +681,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C7ControlAux2AutoRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C7ControlAux2AutoRadio.CheckedChanged
         If isInitialised Then
             If C7ControlAux2AutoRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(7, 1, ReturnedRegisters7(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(7, 1, ReturnedRegisters7(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C7ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
@@ -699,9 +699,9 @@ Partial Public Class DeviceControlDialog
     Private Sub C7ControlAux2OnRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C7ControlAux2OnRadio.CheckedChanged
         If isInitialised Then
             If C7ControlAux2OnRadio.Checked Then
-                Dim Dummy As Integer
-                Dummy = WriteAux12ClassicValue(7, 2, ReturnedRegisters7(63) And &HFFFF, 2)
-                Select Case Dummy
+                Dim Ret As Integer
+                Ret = WriteAux12ClassicValue(7, 2, ReturnedRegisters7(63) And &HFFFF, 2)
+                Select Case Ret
                     Case -1
                         C7ControlErrLabel.Text = ClassicDLLErrorText
                         isInitialised = False
