@@ -38,7 +38,7 @@ Module AxsAuto_Fuctions
                     If ErrorOccurred = -1 Then
                         MyDialogBoxForm.MyDialogBoxMsg = "Error Occurred, Failed to Change Mode Ac Mode" & Chr(13) & "'Use_AC_Mode_Change' To Off/Drop "
                         MyDialogBoxForm.MyDialogBoxType = 3
-                        Dim DialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog()
+                        MyDialogBoxForm.ShowDialog()
                     Else
                         ProgramMain.AutoAcStatePictureBox.Image = My.Resources.led_red
                     End If
@@ -72,7 +72,7 @@ Module AxsAuto_Fuctions
                 If ErrorOccurred = -1 Then
                     MyDialogBoxForm.MyDialogBoxMsg = "Error Occurred, Failed to Change Mode AC Mode" & Chr(13) & "'Use_AC_Mode_Change' To On/Use "
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim DialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
                 Else
                     ProgramMain.AutoAcStatePictureBox.Image = My.Resources.led_green
                 End If
@@ -117,7 +117,7 @@ Module AxsAuto_Fuctions
                 If TurnOn = -1 Then
                     MyDialogBoxForm.MyDialogBoxMsg = "Error Occurred, Failed to Turn On charger" & Chr(13) & "'Set_Inverter_Charger_Mod' To 2=Auto "
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim DialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
                 Else
                     GlobalDeviceControl.ChargOffOn = True
                 End If
@@ -129,7 +129,7 @@ Module AxsAuto_Fuctions
                     If TurnOff = -1 Then
                         MyDialogBoxForm.MyDialogBoxMsg = "Error Occurred, Failed to Turn off charger" & Chr(13) & "'Set_Inverter_Charger_Mod' To 1=Disabled "
                         MyDialogBoxForm.MyDialogBoxType = 3
-                        Dim DialogAnswer As DialogResult = MyDialogBoxForm.ShowDialog()
+                        MyDialogBoxForm.ShowDialog()
                     Else
                         GlobalDeviceControl.ChargOffOn = False
                         GlobalDeviceControl.AutoCharge_TimerRuning = False

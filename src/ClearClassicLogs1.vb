@@ -43,7 +43,7 @@ Public Class ClearClassicLogs1
         If validip = False Then
             MyDialogBoxForm.MyDialogBoxMsg = "Not A Valid IPAddress" & Environment.NewLine & "Please Check Settings "
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim theMysearchBox2 As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         End If
     End Sub
     ''' <summary>
@@ -100,7 +100,7 @@ Public Class ClearClassicLogs1
                     InfoBottomTextLabel2.Text = "Write writeCLrFlag4354 Error " & ErrorText & Environment.NewLine
                     MyDialogBoxForm.MyDialogBoxMsg = result & " Error: writeCLrFlag4354, " & Chr(13) & ErrorText & Chr(13) & ex.Message
                     MyDialogBoxForm.MyDialogBoxType = 3
-                    Dim theMysearchBox2 As DialogResult = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
                 End Try
 
                 ' 1280 is the only result treated as success. The success case disconnects and
@@ -160,7 +160,7 @@ Public Class ClearClassicLogs1
                 InfoBottomTextLabel2.Text = "Requested Remote Device Address " & CCL_Ip & ":" & CCL_Port & "  Dns lookup Failed,  Check Settings, Ip Address " & vbCr & DnsErrorText
                 MyDialogBoxForm.MyDialogBoxMsg = "Requested Remote Device Address " & CCL_Ip & ":" & CCL_Port & "Dns lookup Failed,  Check Settings, Ip Address " & vbCr & DnsErrorText
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim theMysearchBox2 As DialogResult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
                 Return -1
             End If
         End If
@@ -187,7 +187,7 @@ Public Class ClearClassicLogs1
             InfoBottomTextLabel2.Text = "ConnectToClassic Error occurred, ErrorCode: " & ex.Message & "  " & Result & Environment.NewLine
             MyDialogBoxForm.MyDialogBoxMsg = "ConnectToClassic Error occurred" & vbCr & ErrorText & vbCr & ex.Message
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim theMysearchBox2 As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         End Try
         Return -1 'exit AND DISCONECT
     End Function
@@ -218,7 +218,7 @@ Public Class ClearClassicLogs1
                 InfoBottomTextLabel2.Text = InfoBottomTextLabel2.Text & "Write Unlock Error, Check Password " & vbCr & ErrorText & Environment.NewLine
                 MyDialogBoxForm.MyDialogBoxMsg = Result & " Error: Write Unlock, " & vbCr & ErrorText
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim theMysearchBox2 As DialogResult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
                 Return -1
             End If
         Catch ex As Exception
@@ -226,7 +226,7 @@ Public Class ClearClassicLogs1
             InfoBottomTextLabel2.Text = "Write Unlock Error " & ErrorText & Environment.NewLine
             MyDialogBoxForm.MyDialogBoxMsg = Result & " Error: Write Unlock, " & vbCr & ErrorText
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim theMysearchBox2 As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         End Try
         Return 1
     End Function

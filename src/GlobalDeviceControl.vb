@@ -99,8 +99,7 @@ Module GlobalDeviceControl
                 ClassicDllErrorText = ClassicDllErrorText + "Write Unlock Error, Check Password = " + SnPasword
                 MyDialogBoxForm.MyDialogBoxMsg = " Error: Write Unlock, Check Password  "
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim Result123 As New DialogResult
-                Result123 = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
                 DisconnectClassic()
                 Result = -1
                 Return (Result)
@@ -110,8 +109,7 @@ Module GlobalDeviceControl
                 ClassicDllErrorText = "Write Unlock Error " + vbCr + ErroText
                 MyDialogBoxForm.MyDialogBoxMsg = CStr(Ret) + " Error: Write Unlock, " + vbCr + ErroText
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim Result123 As New DialogResult
-                Result123 = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
                 DisconnectClassic()
                 Result = -1
                 Return (Result)
@@ -123,8 +121,7 @@ Module GlobalDeviceControl
 
             MyDialogBoxForm.MyDialogBoxMsg = " Error: Write Unlock  " + vbCr + ErroText + ex.Message
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim Result123 As New DialogResult
-            Result123 = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         End Try
 
         Result = 1
@@ -161,8 +158,7 @@ Module GlobalDeviceControl
             ClassicDllErrorText = " Error: Connecting To Classic " + ErroText
             MyDialogBoxForm.MyDialogBoxMsg = CStr(Ret) + " Error: Connecting To Classic  " + Ip + vbCr + ErroText + vbCr + ex.Message
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim Result123 As New DialogResult
-            Result123 = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
             DisconnectClassic()
             ' Exit Function returns the default 0, which differs from both 1 (connected) and -1
             ' (refused).

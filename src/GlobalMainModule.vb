@@ -240,7 +240,7 @@ functionerror:
                 ExceptionMessage = "Requested Remote Device Address " & ipAddress & ":" & tcpPort & "  Dns lookup Failed,  Check Settings, Ip Address " & vbCr & DnsErrorText
                 MyDialogBoxForm.MyDialogBoxMsg = "Requested Remote Device Address " & ipAddress & ":" & tcpPort & "Dns lookup Failed,  Check Settings, Ip Address " & vbCr & DnsErrorText
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim MyDialogBox As DialogResult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
                 Return -1
             End If
         End If
@@ -287,7 +287,7 @@ functionerror:
                 ExceptionMessage = "No Device Found At  Ip/Port  " & ipAddress & ":" & tcpPort
                 MyDialogBoxForm.MyDialogBoxMsg = ExceptionMessage
                 MyDialogBoxForm.MyDialogBoxType = 3
-                Dim MyDialogBox As DialogResult = MyDialogBoxForm.ShowDialog()
+                MyDialogBoxForm.ShowDialog()
                 tcpClient.Close()
                 Return -1
             End If
@@ -295,7 +295,7 @@ functionerror:
         Catch e As SocketException
             MyDialogBoxForm.MyDialogBoxMsg = "The Requested Remote Ip/Port " & ipAddress & ":" & tcpPort & " Is Not Available" & vbCr & "SocketException " & e.SocketErrorCode & "      " & e.Message
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim MyDialogBox As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
 
             ' The dialog above has already shown the error; these branches only set
             ' ExceptionMessage for the caller.
@@ -329,22 +329,22 @@ functionerror:
 
             MyDialogBoxForm.MyDialogBoxMsg = ExceptionMessage
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim MyDialogBox As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         Catch ex As AccessViolationException
             ExceptionMessage = "Error AccessViolation occurred" & ex.ToString()
             MyDialogBoxForm.MyDialogBoxMsg = ExceptionMessage
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim MyDialogBox As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         Catch ex As ArgumentNullException
             ExceptionMessage = "Error ArgumentNullException occurred" & ex.ToString()
             MyDialogBoxForm.MyDialogBoxMsg = ExceptionMessage
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim MyDialogBox As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         Catch ex As Exception
             ExceptionMessage = "Error Exception occurred" & ex.ToString()
             MyDialogBoxForm.MyDialogBoxMsg = ExceptionMessage
             MyDialogBoxForm.MyDialogBoxType = 3
-            Dim MyDialogBox As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         Finally
             If tcpClient IsNot Nothing Then tcpClient.Close()
         End Try
@@ -553,7 +553,7 @@ functionerror:
                 MyDialogBoxForm.MyDialogBoxMsg = ex.ToString & vbCrLf & vbCrLf & "Make Sure The Sound file Is  Located In :" & GetAppPath()
             End If
             MyDialogBoxForm.MyDialogBoxType = 1
-            Dim MyDialogBox As DialogResult = MyDialogBoxForm.ShowDialog()
+            MyDialogBoxForm.ShowDialog()
         End Try
     End Sub
 End Module

@@ -66,7 +66,7 @@ Public Class MainMenu
                     ExceptionMessageAXS = "Error Disconnect AXS "
                     MyDialogBoxForm.MyDialogBoxMsg = "Disconnect Error Occurred" & Chr(13) & "ErrorCode: " & ex.Message
                     MyDialogBoxForm.MyDialogBoxType = 3        '0=info  1=question yes/no  2=fatal error 3=disconnect 4=non fatal error
-                    Dim result As DialogResult = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
 
 
                 End Try
@@ -114,7 +114,7 @@ Public Class MainMenu
                     ExceptionMessageAXS = "Error Disconnect AXS "
                     MyDialogBoxForm.MyDialogBoxMsg = "Disconnect Error Occurred" & Chr(13) & "ErrorCode: " & ex.Message
                     MyDialogBoxForm.MyDialogBoxType = 3        '0=info  1=question yes/no  2=fatal error 3=disconnect 4=non fatal error
-                    Dim result As DialogResult = MyDialogBoxForm.ShowDialog()
+                    MyDialogBoxForm.ShowDialog()
 
 
                 End Try
