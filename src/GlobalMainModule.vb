@@ -288,10 +288,8 @@ functionerror:
                 MyDialogBoxForm.MyDialogBoxMsg = ExceptionMessage
                 MyDialogBoxForm.MyDialogBoxType = 3
                 MyDialogBoxForm.ShowDialog()
-                tcpClient.Close()
                 Return -1
             End If
-            If tcpClient.Connected() = True Then tcpClient.Close()
         Catch e As SocketException
             MyDialogBoxForm.MyDialogBoxMsg = "The Requested Remote Ip/Port " & ipAddress & ":" & tcpPort & " Is Not Available" & vbCr & "SocketException " & e.SocketErrorCode & "      " & e.Message
             MyDialogBoxForm.MyDialogBoxType = 3
