@@ -1097,13 +1097,12 @@ Module MakeWebPage
             JsString = JsString & StartQt & CStr(CUInt(RegistersValuesConext(0).ChargerEnable)) & EndQt
             JsString = JsString & StartQt & CStr(CUInt(RegistersValuesConext(0).GridSupport)) & EndQt
             JsString = JsString & StartQt & CStr(RegistersValuesConext(0).ACQualDuration) & EndQt
-            JsString = JsString & StartQt & "NotUsed" & EndLine
         Catch ex As Exception
-            JsString = JsString & StartQt & "NotUsed" & EndLine
             ExceptionMessageConext = "Conext Error Exception occurred " + ex.ToString
             ' MsgBox is modal, so this update waits until the dialog is closed.
             MsgBox(ex.ToString)
         End Try
+        JsString = JsString & StartQt & "NotUsed" & EndLine
     End Sub
 
     ''' <summary>
@@ -1152,12 +1151,11 @@ Module MakeWebPage
             JsString = JsString & StartQt & CStr(CUInt(RegistersValuesConext(1).ChargerEnable)) & EndQt
             JsString = JsString & StartQt & CStr(CUInt(RegistersValuesConext(1).GridSupport)) & EndQt
             JsString = JsString & StartQt & CStr(RegistersValuesConext(1).ACQualDuration) & EndQt
-            JsString = JsString & StartQt & "NotUsed" & EndLine
         Catch ex As Exception
-            JsString = JsString & StartQt & "NotUsed" & EndLine
             ExceptionMessageConext = "Conext Error Exception occurred " + ex.ToString
             MsgBox(ex.ToString)
         End Try
+        JsString = JsString & StartQt & "NotUsed" & EndLine
     End Sub   'Xw2
 
 End Module
