@@ -39,7 +39,7 @@ Public Class ClassicUnitsTests
     <Fact>
     Public Sub OkAppliesNewAddressAndHidesUnit()
         Dim S = MySettings.Default
-        Dim OldIp = S.Classic2IP
+        Dim OldIp = S.Classic2IP, OldSer2 = S.Classic2Ser, OldSer3 = S.Classic3Ser
         Dim main = MyProject.Forms.ProgramMain
         Dim form = MyProject.Forms.MainSettings
         Try
@@ -47,25 +47,27 @@ Public Class ClassicUnitsTests
             main.Classic3GroupBox.Visible = True
             form.Show()
             form.Classic2IP_TextBox.Text = "127.0.0.1"
+            S.Classic2Ser = "1111" : S.Classic3Ser = "2222"
             form.ShowC3onMainCheckBox.Checked = False
             form.OK_Button.PerformClick()
             Assert.Equal("127.0.0.1", Classic2_Ip)
             Assert.Equal("127.0.0.1", S.Classic2IP)
+            Assert.Equal("1111", Classic2_Serial)
             Assert.False(S.ShowC3onMainCheck)
             Assert.False(main.Classic3GroupBox.Visible)
         Finally
-            S.Classic2IP = OldIp
+            S.Classic2IP = OldIp : S.Classic2Ser = OldSer2 : S.Classic3Ser = OldSer3
         End Try
     End Sub
 
     <Fact>
-    Public Sub BasicSetupOpensAsSavedAndOkShowsClassic5AmpsOut()
+    Public Sub BasicSetupOpensAsSavedAndOkShowsClassic5And6AmpsOut()
         Dim S = MySettings.Default
         Dim main = MyProject.Forms.ProgramMain
         Try
-            S.AddSecondClassic_Check = False : S.AddFourthClassic_Check = True : S.AddFifthClassic_Check = True
-            S.ShowC4onMainCheck = True : S.ShowC5onMainCheck = True : S.ShowHide_6_7 = True
-            S.Cl4Show_A_out_Check = False : S.Cl5Show_A_out_Check = True
+            S.AddSecondClassic_Check = False : S.AddFourthClassic_Check = True : S.AddFifthClassic_Check = True : S.AddSixthClassic_Check = True
+            S.ShowC4onMainCheck = True : S.ShowC5onMainCheck = True : S.ShowC6onMainCheck = True : S.ShowHide_6_7 = True
+            S.Cl4Show_A_out_Check = False : S.Cl5Show_A_out_Check = True : S.Cl6Show_A_out_Check = True
             main.Show()
             MyProject.Forms.MainSettings = Nothing
             Dim form = MyProject.Forms.MainSettings
@@ -78,10 +80,11 @@ Public Class ClassicUnitsTests
             Assert.True(form.Show_TotalClassic_7_WattsCheck.Visible)
             form.OK_Button.PerformClick()
             Assert.True(main.C5Data3.Visible)
+            Assert.True(main.C6Data3.Visible)
             Assert.False(main.C4Data3.Visible)
         Finally
-            S.AddFourthClassic_Check = False : S.AddFifthClassic_Check = False : S.ShowHide_6_7 = False
-            S.ShowC4onMainCheck = False : S.ShowC5onMainCheck = False
+            S.AddFourthClassic_Check = False : S.AddFifthClassic_Check = False : S.AddSixthClassic_Check = False : S.ShowHide_6_7 = False
+            S.ShowC4onMainCheck = False : S.ShowC5onMainCheck = False : S.ShowC6onMainCheck = False
         End Try
     End Sub
 
